@@ -1,0 +1,6 @@
+Imports BravoFen.LorsarixRMWebService
+Namespace Global.BravoFen
+Partial Public Class DllReq
+
+End Class
+End Namespace

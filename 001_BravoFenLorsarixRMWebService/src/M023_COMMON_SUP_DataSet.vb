@@ -1,0 +1,3 @@
+Partial Class M023_COMMON_SUP_DataSet
+
+End Class

@@ -1,0 +1,2 @@
+Partial Class M081_RT_CONTENTS_DataSet
+End Class

@@ -1,0 +1,2 @@
+Partial Class M091_RT_DEPARTMENT_GDS_TEL_NO_DataSet
+End Class
