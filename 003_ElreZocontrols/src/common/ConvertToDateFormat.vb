@@ -198,7 +198,7 @@ Public Class ConvertToDateFormat
             retDate.Append(year)
         End If
         Dim dtFormat As String
-        Dim ProvInfo As System.Globalization.IFormatProvider
+        Dim ProvInfo As System.IFormatProvider
         ' Digit months are padded to two places and read with the current culture; letter months
         ' are read as MMM abbreviated names with the invariant culture.
         If IsNumeric(month) Then
