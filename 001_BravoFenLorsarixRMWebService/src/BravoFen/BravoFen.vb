@@ -124,7 +124,7 @@ Public Class BravoFen
                 End Try
             End If
 
-            Using zip As ZipFile = ZipFile.Read(appRootPath & ".zip", System.Text.Encoding.GetEncoding("shift_jis"))
+            Using zip As ZipFile = ZipFile.Read(appRootPath & ".zip", New ReadOptions With {.Encoding = System.Text.Encoding.GetEncoding("shift_jis")})
                 zip.ExtractExistingFile = ExtractExistingFileAction.OverwriteSilently
                 Dim extractRoot As String = Path.GetFullPath(LocalRoot)
                 For Each entry As ZipEntry In zip

@@ -8,7 +8,7 @@ Public Class CreateRMWebServiceClient
         System.Net.ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls11 Or SecurityProtocolType.Tls12
         Dim parameterUtil As New ParameterUtil
         Dim tmpClient As New LorsarixRMWebService.Service
-        tmpClient.Url = "https://www.app-service.example/RMWebService/Service.asmx"
+        tmpClient.Url = LorsarixRMWebService.My.MySettings.Default.BravoFen_LorsarixRMWebService_Service
         tmpClient.EnableDecompression = True
         tmpClient.Credentials = New NetworkCredential(parameterUtil.NETWORK_ID, parameterUtil.NETWORK_PASSWORD)
         Return tmpClient
