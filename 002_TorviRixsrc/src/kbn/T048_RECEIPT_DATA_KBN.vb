@@ -116,7 +116,6 @@ Namespace kbn
                     kbn = kbnUtil.setKbn("92", "保険（現金）", kbn)
                     kbn = kbnUtil.setKbn("93", "保険（NICOS）", kbn)
                     kbn = kbnUtil.setKbn("94", "保険（振替）", kbn)
-                    kbn = kbnUtil.setKbn("94", "保険（振替）", kbn)
                     kbn = kbnUtil.setKbn("95", "売掛金", kbn)
                     kbn = kbnUtil.setKbn("96", "振替", kbn)
                     kbn = kbnUtil.setKbn("21", "調整", kbn)

@@ -133,6 +133,7 @@ Public Class ClientCommission
             If dsCommission.Tables.Contains("M215_RT_COMMISSION") = True Then
                 Dim ds As New DataSet
                 ds.Merge(dsCommission.Tables("M215_RT_COMMISSION"))
+                ds.Tables("M215_RT_COMMISSION").TableName = "M162_CLIENT_COMM"
                 'Ç©Ç»ÇÁÇ∏M162_CLIENT_COMMÇ‡ìKópÇ∑ÇÈÅB
                 GetRATE_PRICE_KBN(ds, DATE_, PRICE_, GOODS_KBN, CARRIER_CD, DEP_PLACE, ARR_PLACE, SEAT_CLASS, FARE_TYPE, BOOKING_CLASS, OPTION_KBN, SUP_CD, RATE_PRICE_KBN, RATE_PRICE, TAX_RATE, RATE_PRICE_SUB)
             End If

@@ -9,11 +9,12 @@ Public Class DiscountUtil
 
     ''' <summary>
     ''' Flat-argument entry point. It sums the passengers and treats goods kind "02" as hotel-only,
-    ''' then delegates with a new DataSet that has no tables.
+    ''' then delegates with a new DataSet holding an empty PAGE_03, PAGE_04 and a copy of
+    ''' RES_ORDER_DATA, and returns that DataSet with the discount lines added.
     ''' </summary>
     Public Function Calc(RT_CD As String, SEASONALITY As String, SEASONALITY_KBN As String, GOODS_CD As String, GOODS_KBN As String, RES_DATE As String, RES_TIME As String, DEP_DATE As String, DEP_TIME As String, RET_DATE As String, NUM_ADULT As Integer, NUM_CHILD As Integer, NUM_INFANT As Integer, CLIENT_PREFECTURE_CD As String, COUPON_CD As String, MEMBER_CD As String, dtPAGE_04 As DataTable, dtRES_ORDER_DATA As DataTable, ARR_CD As String, dtGOODS_CLASS_DEFINITION As DataTable, dtM035_COMMON_ACCOUNT_TYPE As DataTable, ByRef ErrMsg As String) As DataSet
         Dim PAX_NUM = NUM_ADULT + NUM_CHILD + NUM_INFANT
-        Dim STAY_DAYS As Integer = DateDiff(DateInterval.Day, CDate(RET_DATE), CDate(DEP_DATE))
+        Dim STAY_DAYS As Integer = DateDiff(DateInterval.Day, CDate(DEP_DATE), CDate(RET_DATE))
 
         Dim IsHotelOnly As Boolean = False
         If GOODS_KBN.Equals("02") Then
@@ -21,8 +22,12 @@ Public Class DiscountUtil
         End If
 
         Dim dsRR097 = New DataSet
+        dsRR097.Tables.Add("PAGE_03")
+        If dtPAGE_04 IsNot Nothing Then dsRR097.Tables.Add("PAGE_04").Merge(dtPAGE_04)
+        dsRR097.Tables.Add("RES_ORDER_DATA").Merge(dtRES_ORDER_DATA)
         '処理(ホテル宿泊情報を集計してから計算するように修正したものを呼び出す)
-        Calc(RT_CD, ARR_CD, CLIENT_PREFECTURE_CD, dtRES_ORDER_DATA, PAX_NUM, STAY_DAYS, IsHotelOnly, dtM035_COMMON_ACCOUNT_TYPE, ErrMsg, RET_DATE, DEP_TIME, dtGOODS_CLASS_DEFINITION, RES_DATE, RES_TIME, COUPON_CD, MEMBER_CD, dsRR097)
+        Calc(RT_CD, ARR_CD, CLIENT_PREFECTURE_CD, dsRR097.Tables("RES_ORDER_DATA"), PAX_NUM, STAY_DAYS, IsHotelOnly, dtM035_COMMON_ACCOUNT_TYPE, ErrMsg, RET_DATE, DEP_TIME, dtGOODS_CLASS_DEFINITION, RES_DATE, RES_TIME, COUPON_CD, MEMBER_CD, dsRR097)
+        Return dsRR097
     End Function
 
     ''' <summary>

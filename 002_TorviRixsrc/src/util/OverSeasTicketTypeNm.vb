@@ -132,7 +132,7 @@ Namespace util
 
                 Else
 
-                    RET_DAYS = zero(TICKET_TYPE.Substring(1, 3))
+                    RET_DAYS = TICKET_TYPE.Substring(1, 3)
 
                 End If
 
