@@ -104,10 +104,10 @@ Public Class BravoFen
             Dim wc As WebClient = New WebClient()
             If IS_NEW.Equals("") Then
                 wc.DownloadFile(
-                    "https://www.app-service.example/RMWebService/application/" + APP_ID + ".zip",
+                    LorsarixRMWebService.My.MySettings.Default.ApplicationUrl + APP_ID + ".zip",
                     appRootPath + ".zip")
             Else
-                Dim downloadUrl = String.Format("https://www.app-service.example/RMWebService/application/rr/{0}/{1}/{2}.zip", CONNECTION_MODE, IS_NEW, APP_ID)
+                Dim downloadUrl = String.Format(LorsarixRMWebService.My.MySettings.Default.ApplicationUrl + "rr/{0}/{1}/{2}.zip", CONNECTION_MODE, IS_NEW, APP_ID)
                 wc.DownloadFile(
                     downloadUrl,
                     appRootPath + ".zip")

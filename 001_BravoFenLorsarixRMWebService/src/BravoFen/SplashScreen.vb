@@ -25,5 +25,15 @@ Public Class SplashScreen
         End Set
     End Property
 
+    ''' <summary>
+    ''' 子コントロールも描き直す (Mono の Form.Refresh は子ウィンドウを描かないため)
+    ''' </summary>
+    Public Overrides Sub Refresh()
+        MyBase.Refresh()
+        For Each child As Control In Controls
+            child.Update()
+        Next
+    End Sub
+
 End Class
 End Namespace
