@@ -1,7 +1,5 @@
 Imports System.IO
 Imports System.IO.Compression
-Imports System.Net
-Imports System.Net.Sockets
 Imports System.Text
 Imports System.Text.RegularExpressions
 
@@ -38,26 +36,9 @@ Public Class BravoFenProgramFixture
         WriteZip(Path.Combine(data, "application", "rr", "3", "1.0.1", "LorsarixRR.zip"),
                  "LorsarixRR/LorsarixRR000.exe", client, "../evil.txt", Encoding.ASCII.GetBytes("outside"))
 
-        Dim port As Integer
-        For attempt As Integer = 1 To 3
-            Dim probe As New TcpListener(IPAddress.Loopback, 0)
-            probe.Start()
-            port = CType(probe.LocalEndpoint, IPEndPoint).Port
-            probe.Stop()
-            Stub = New Process
-            Stub.StartInfo = New ProcessStartInfo("mono", """" & Path.Combine(built, "RMWebServiceStub.exe") & """ " & port & " """ & data & """") With {
-                .UseShellExecute = False, .RedirectStandardOutput = True}
-            Stub.Start()
-            Dim line = Stub.StandardOutput.ReadLineAsync()
-            If line.Wait(30000) AndAlso line.Result = "Listening on http://127.0.0.1:" & port & "/RMWebService/" Then
-                Exit For
-            End If
-            StopProcess(Stub)
-            Stub = Nothing
-        Next
-        If Stub Is Nothing Then
-            Throw New InvalidOperationException("The RM web service stand-in did not start.")
-        End If
+        Dim started = StartStandIn(data)
+        Stub = started.Stub
+        Dim port As Integer = started.Port
 
         Directory.CreateDirectory(AppFolder)
         For Each file As String In Directory.GetFiles(built)
@@ -82,14 +63,7 @@ Public Class BravoFenProgramFixture
     End Sub
 
     Public Shared Sub StopProcess(ByVal running As Process)
-        Try
-            If Not running.HasExited Then
-                running.Kill()
-            End If
-            running.WaitForExit(10000)
-        Catch ex As InvalidOperationException
-        End Try
-        running.Dispose()
+        StandIn.StopProcess(running)
     End Sub
 
     ''' <summary>A new empty folder to be the program's HOME (and working folder).</summary>

@@ -1,9 +1,6 @@
 Imports System.Configuration
 Imports System.IO
-Imports System.Net
-Imports System.Net.Sockets
 Imports System.Reflection
-Imports System.Text
 Imports System.Threading
 Imports System.Web.Services.Protocols
 Imports BravoFen.LorsarixRMWebService
@@ -37,19 +34,14 @@ Public Class ServiceClientStubFixture
         File.WriteAllText(Path.Combine(DataFolder, "M075_TRPR_VERSION.xml"), VersionData)
         OriginalUrl = BravoFenSettings(SettingName)
 
-        ' A port found free can be taken before the stand-in binds it; then try another.
-        Dim failures As New StringBuilder
-        For attempt As Integer = 1 To 3
-            Dim port As Integer = FreePort()
-            Dim started As Diagnostics.Process = StartStub(port, failures)
-            If started IsNot Nothing Then
-                StubProcess = started
-                ServiceUrl = "http://127.0.0.1:" & port & "/RMWebService/Service.asmx"
-                Return
-            End If
-        Next
-        Directory.Delete(DataFolder, True)
-        Throw New InvalidOperationException("The RM web service stand-in did not start:" & Environment.NewLine & failures.ToString())
+        Try
+            Dim started = StartStandIn(DataFolder)
+            StubProcess = started.Stub
+            ServiceUrl = "http://127.0.0.1:" & started.Port & "/RMWebService/Service.asmx"
+        Catch
+            Directory.Delete(DataFolder, True)
+            Throw
+        End Try
     End Sub
 
     ''' <summary>
@@ -73,120 +65,9 @@ Public Class ServiceClientStubFixture
         End Get
     End Property
 
-    Private Shared Function FreePort() As Integer
-        Dim probe As New TcpListener(IPAddress.Loopback, 0)
-        probe.Start()
-        Try
-            Return CType(probe.LocalEndpoint, IPEndPoint).Port
-        Finally
-            probe.Stop()
-        End Try
-    End Function
-
-    ''' <summary>
-    ''' The stand-in's exe: copied beside this test assembly by the project reference, or else
-    ''' in the stub project's own build output.
-    ''' </summary>
-    Private Shared Function StubPath() As String
-        Dim testFolder As String = Path.GetDirectoryName(New Uri(GetType(ServiceClientStubFixture).Assembly.CodeBase).LocalPath)
-        Dim beside As String = Path.Combine(testFolder, "RMWebServiceStub.exe")
-        If File.Exists(beside) Then
-            Return beside
-        End If
-        Dim folder As DirectoryInfo = New DirectoryInfo(testFolder)
-        Do While folder IsNot Nothing
-            Dim output As String = Path.Combine(folder.FullName, "stubs", "RMWebServiceStub", "bin")
-            If Directory.Exists(output) Then
-                Dim newest As FileInfo = Nothing
-                For Each built As FileInfo In New DirectoryInfo(output).GetFiles("RMWebServiceStub.exe", SearchOption.AllDirectories)
-                    If newest Is Nothing OrElse built.LastWriteTimeUtc > newest.LastWriteTimeUtc Then
-                        newest = built
-                    End If
-                Next
-                If newest IsNot Nothing Then
-                    Return newest.FullName
-                End If
-            End If
-            folder = folder.Parent
-        Loop
-        Throw New FileNotFoundException("RMWebServiceStub.exe not found beside " & testFolder & " nor under stubs/RMWebServiceStub/bin.")
-    End Function
-
-    ''' <summary>
-    ''' Starts the stand-in and waits for its "Listening on" line. Returns Nothing, with what it
-    ''' said added to failures, when it ends or stays silent instead.
-    ''' </summary>
-    Private Function StartStub(ByVal port As Integer, ByVal failures As StringBuilder) As Diagnostics.Process
-        Dim exe As String = StubPath()
-        Dim stub As New Diagnostics.Process
-        If Type.GetType("Mono.Runtime") IsNot Nothing Then
-            stub.StartInfo.FileName = "mono"
-            stub.StartInfo.Arguments = """" & exe & """ " & port & " """ & DataFolder & """"
-        Else
-            stub.StartInfo.FileName = exe
-            stub.StartInfo.Arguments = port & " """ & DataFolder & """"
-        End If
-        stub.StartInfo.UseShellExecute = False
-        stub.StartInfo.CreateNoWindow = True
-        stub.StartInfo.RedirectStandardOutput = True
-        stub.StartInfo.RedirectStandardError = True
-        stub.EnableRaisingEvents = True
-
-        Dim ready As New ManualResetEventSlim(False)
-        Dim said As New StringBuilder
-        Dim expected As String = "Listening on http://127.0.0.1:" & port & "/RMWebService/"
-        AddHandler stub.OutputDataReceived,
-            Sub(sender, e)
-                If e.Data Is Nothing Then
-                    ready.Set()
-                    Return
-                End If
-                SyncLock said
-                    said.AppendLine(e.Data)
-                End SyncLock
-                If e.Data = expected Then
-                    ready.Set()
-                End If
-            End Sub
-        AddHandler stub.ErrorDataReceived,
-            Sub(sender, e)
-                If e.Data IsNot Nothing Then
-                    SyncLock said
-                        said.AppendLine(e.Data)
-                    End SyncLock
-                End If
-            End Sub
-        AddHandler stub.Exited, Sub(sender, e) ready.Set()
-
-        stub.Start()
-        stub.BeginOutputReadLine()
-        stub.BeginErrorReadLine()
-        ready.Wait(TimeSpan.FromSeconds(30))
-        If Not stub.HasExited AndAlso said.ToString().Contains(expected) Then
-            Return stub
-        End If
-        StopStub(stub)
-        SyncLock said
-            failures.AppendLine("port " & port & ": " & said.ToString())
-        End SyncLock
-        Return Nothing
-    End Function
-
-    Private Shared Sub StopStub(ByVal stub As Diagnostics.Process)
-        Try
-            If Not stub.HasExited Then
-                stub.Kill()
-            End If
-            stub.WaitForExit(10000)
-        Catch ex As InvalidOperationException
-            ' It ended on its own in between.
-        End Try
-        stub.Dispose()
-    End Sub
-
     Public Sub Dispose() Implements IDisposable.Dispose
         BravoFenSettings(SettingName) = OriginalUrl
-        StopStub(StubProcess)
+        StopProcess(StubProcess)
         Try
             Directory.Delete(DataFolder, True)
         Catch ex As IOException
