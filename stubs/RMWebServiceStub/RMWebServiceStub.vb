@@ -67,20 +67,10 @@ Module Program
         Dim context As HttpListenerContext = CType(state, HttpListenerContext)
         Try
             Dim requestPath As String = context.Request.Url.AbsolutePath
-            If String.Equals(requestPath, ServicePath, StringComparison.OrdinalIgnoreCase) Then
-                If context.Request.HttpMethod = "POST" Then
-                    AnswerSoap(context)
-                Else
-                    context.Response.AddHeader("Allow", "POST")
-                    SendStatus(context, 405)
-                End If
-            ElseIf requestPath.StartsWith(ApplicationPath, StringComparison.OrdinalIgnoreCase) Then
-                If context.Request.HttpMethod = "GET" OrElse context.Request.HttpMethod = "HEAD" Then
-                    SendApplicationFile(context, requestPath.Substring(ApplicationPath.Length))
-                Else
-                    context.Response.AddHeader("Allow", "GET, HEAD")
-                    SendStatus(context, 405)
-                End If
+            If String.Equals(requestPath, ServicePath, StringComparison.OrdinalIgnoreCase) AndAlso context.Request.HttpMethod = "POST" Then
+                AnswerSoap(context)
+            ElseIf requestPath.StartsWith(ApplicationPath, StringComparison.OrdinalIgnoreCase) AndAlso context.Request.HttpMethod = "GET" Then
+                SendApplicationFile(context, requestPath.Substring(ApplicationPath.Length))
             Else
                 SendStatus(context, 404)
             End If
@@ -303,9 +293,7 @@ Module Program
                 context.Response.ContentType = "application/octet-stream"
             End If
             context.Response.ContentLength64 = content.Length
-            If context.Request.HttpMethod = "GET" Then
-                content.CopyTo(context.Response.OutputStream)
-            End If
+            content.CopyTo(context.Response.OutputStream)
         End Using
     End Sub
 
