@@ -25,6 +25,14 @@ Public Class AddressTests
     End Sub
 
     <Theory>
+    <InlineData("ASX")>
+    <InlineData("")>
+    Public Sub DevelopmentUserAndNoUserGetTheParentOfTheStartupFolder(rtCd As String)
+        Dim startup = Windows.Forms.Application.StartupPath
+        Assert.Equal(Path.GetDirectoryName(startup), sv.GetLorsarixRootPath(rtCd))
+    End Sub
+
+    <Theory>
     <InlineData("91", "http://api.booking-portal.example", "https://intl.booking-portal.example")>
     <InlineData("94", "https://test.intl.booking-portal.example", "https://test.intl.booking-portal.example")>
     <InlineData("", "https://www.booking-portal.example", "https://www.booking-portal.example")>

@@ -984,7 +984,7 @@ Public Class SetValue
             Case "ASX", ""
                 '開発か端末のLorsarixフォルダにLorsarixのルートフォルダ有
                 Dim AP As String = Windows.Forms.Application.StartupPath
-                Dim LB As Integer = AP.LastIndexOf("\")
+                Dim LB As Integer = AP.LastIndexOf(IO.Path.DirectorySeparatorChar)
                 LorsarixRootPath = AP.Substring(0, LB)
             Case Else
                 LorsarixRootPath = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\Lorsarix"
