@@ -9,7 +9,8 @@
 # Each message box the program shows is saved as a screenshot in the data folder and waits for
 # Enter in this terminal, which answers it with OK. BRAVOFEN_AUTO_OK=1 answers them by itself.
 # BRAVOFEN_DATA=folder uses that data folder instead of a new temporary one. HOME is the one the
-# program installs under (HOME/Lorsarix); set it to try a clean one.
+# program installs under (HOME/Lorsarix; for ASX or "" the parent of BravoFen.exe's folder); set
+# it to try a clean one.
 set -euo pipefail
 
 HERE=$(cd "$(dirname "${BASH_SOURCE[0]}")" && pwd)
@@ -99,11 +100,13 @@ echo "RM web service stand-in: http://127.0.0.1:$PORT/RMWebService/ (data: $DATA
 
 sed -i -E "s#<value>[^<]*/RMWebService/#<value>http://127.0.0.1:$PORT/RMWebService/#" "$BIN/BravoFen.exe.config"
 
-echo "BravoFen.exe $* (installs under $HOME/Lorsarix)"
+# The development user ASX and an empty one install under the parent of BravoFen.exe's folder.
+case "$1" in ASX|"") INSTALL_ROOT=$(dirname "$BIN") ;; *) INSTALL_ROOT="$HOME/Lorsarix" ;; esac
+echo "BravoFen.exe $* (installs under $INSTALL_ROOT)"
 touch "$DATA/run.mark"
 BRAVOFEN_DATA="$DATA" xvfb-run -a bash "$HERE/start.sh" --under-xvfb "$@"
 
-INSTALLED="$HOME/Lorsarix/LorsarixRR"
+INSTALLED="$INSTALL_ROOT/LorsarixRR"
 if [ -f "$INSTALLED/version.txt" ] && [ "$INSTALLED" -nt "$DATA/run.mark" ]; then
     echo "installed in $INSTALLED from $(cat "$INSTALLED/version.txt")"
 fi
