@@ -62,10 +62,6 @@ Public Class BravoFenProgramFixture
         End Using
     End Sub
 
-    Public Shared Sub StopProcess(ByVal running As Process)
-        StandIn.StopProcess(running)
-    End Sub
-
     ''' <summary>A new empty folder to be the program's HOME (and working folder).</summary>
     Public Function NewHome() As String
         Dim home As String = Path.Combine(WorkFolder, "home-" & Guid.NewGuid().ToString("N"))
@@ -202,7 +198,7 @@ Public Class BravoFenProgramTests
             Assert.DoesNotContain(boxes(0), Function(name) name.Contains("Lorsarix"))
             Assert.False(Directory.Exists(Path.Combine(home, "Lorsarix")))
         Finally
-            BravoFenProgramFixture.StopProcess(running)
+            StopProcess(running)
         End Try
     End Sub
 
