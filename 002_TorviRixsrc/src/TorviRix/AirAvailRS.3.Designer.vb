@@ -62,7 +62,7 @@ Partial Public Class AirAvailRS
         Private Sub InitClass()
             Me.columnText = New Global.System.Data.DataColumn("Text", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnText)
-            Me.columnText.Caption = "UserId"
+            Me.columnText.Caption = "Text"
             Me.columnText.DefaultValue = CType("",String)
         End Sub
         
