@@ -160,6 +160,7 @@ Namespace dto
                 ' turned into text first, and a DBNull on the right reads as "", so "" matches it.
                 Return String.Equals(value1.ToString(), value2.ToString(), StringComparison.OrdinalIgnoreCase)
             ElseIf type Is GetType(DateTime) OrElse type Is GetType(Date) Then
+                If Not TypeOf value2 Is Date Then Return False
                 Dim date1 As Date = DirectCast(value1, Date)
                 Dim date2 As Date = DirectCast(value2, Date)
                 ' Only the calendar date counts. 2020-01-05 10:00 and 2020-01-05 18:30 are equal.
@@ -431,8 +432,10 @@ Namespace dto
             Dim sampleDto As DTO_PACKAGE_TICKET = dtolist(0)
             ' The table carries exactly the columns added below, and the row loop writes only
             ' those.
+            dt.Columns.Add("RT_CD", GetType(String))
             dt.Columns.Add("SEASONALITY", GetType(String))
             dt.Columns.Add("SEASONALITY_KBN", GetType(String))
+            dt.Columns.Add("GOODS_CD", GetType(String))
             dt.Columns.Add("SEQ", GetType(Integer))
             dt.Columns.Add("PACKAGE_DAYS", GetType(Integer))
             dt.Columns.Add("TICKET_SEASONALITY", GetType(String))
@@ -453,8 +456,10 @@ Namespace dto
 
             For Each dto As DTO_PACKAGE_TICKET In dtolist
                 Dim r As DataRow = dt.NewRow
+                r("RT_CD") = castNothigToDBNullValue(dto.RT_CD)
                 r("SEASONALITY") = castNothigToDBNullValue(dto.SEASONALITY)
                 r("SEASONALITY_KBN") = castNothigToDBNullValue(dto.SEASONALITY_KBN)
+                r("GOODS_CD") = castNothigToDBNullValue(dto.GOODS_CD)
                 r("SEQ") = castNothigToDBNullValue(dto.SEQ)
                 r("PACKAGE_DAYS") = castNothigToDBNullValue(dto.PACKAGE_DAYS)
                 r("TICKET_SEASONALITY") = castNothigToDBNullValue(dto.TICKET_SEASONALITY)
