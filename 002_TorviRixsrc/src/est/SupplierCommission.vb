@@ -234,21 +234,21 @@ Namespace est
                             ' Carrier, departure and arrival use Contains, so a rule field holding
                             ' several codes in one string matches any of them. Seat class and fare
                             ' type need exact equality.
-                            If CARRIER_CD_Common.Contains(CARRIER_CD) Then
+                            If CARRIER_CD <> "" AndAlso CARRIER_CD_Common.Contains(CARRIER_CD) Then
                                 count_Match_Common += 1
                             Else
                                 blSearchRowCommon = False
                             End If
                         End If
                         If Not DEP_PLACE_CD = "" Then
-                            If DEP_PLACE_CD.Contains(DEP_PLACE) Then
+                            If DEP_PLACE <> "" AndAlso DEP_PLACE_CD.Contains(DEP_PLACE) Then
                                 count_Match_Common += 1
                             Else
                                 blSearchRowCommon = False
                             End If
                         End If
                         If Not ARR_PLACE_CD = "" Then
-                            If ARR_PLACE_CD.Contains(ARR_PLACE) Then
+                            If ARR_PLACE <> "" AndAlso ARR_PLACE_CD.Contains(ARR_PLACE) Then
                                 count_Match_Common += 1
                             Else
                                 blSearchRowCommon = False
@@ -415,7 +415,7 @@ Namespace est
                         Dim count_Match_Common As Integer = 0
 
                         If Not DEP_PLACE_CD = "" Then
-                            If DEP_PLACE_CD.Contains(DEP_PLACE) Then
+                            If DEP_PLACE <> "" AndAlso DEP_PLACE_CD.Contains(DEP_PLACE) Then
                                 count_Match_Common += 1
                             Else
                                 blSearchRowCommon = False
