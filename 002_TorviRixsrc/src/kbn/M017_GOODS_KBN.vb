@@ -211,6 +211,16 @@ Public Class M017_GOODS_KBN
                 ret = kbnUtil.setKbn("7", "顧客＆リスト", ret)
                 ret = kbnUtil.setKbn("8", "パスワードのみ", ret)
 
+            Case "2"
+                ret = kbnUtil.setKbn("1", "List", ret)
+                ret = kbnUtil.setKbn("2", "API", ret)
+                ret = kbnUtil.setKbn("3", "Referrer", ret)
+                ret = kbnUtil.setKbn("4", "Referrer & List", ret)
+                ret = kbnUtil.setKbn("5", "Referrer & API", ret)
+                ret = kbnUtil.setKbn("6", "Customer", ret)
+                ret = kbnUtil.setKbn("7", "Customer & List", ret)
+                ret = kbnUtil.setKbn("8", "Password Only", ret)
+
             Case "3"
 
         End Select
