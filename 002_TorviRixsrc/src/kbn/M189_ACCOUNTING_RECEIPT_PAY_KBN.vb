@@ -83,6 +83,11 @@ Namespace kbn
                     mKbnDS = kbnUtil.setKbn("01", "未払", mKbnDS)
                     mKbnDS = kbnUtil.setKbn("03", "支払済", mKbnDS)
 
+                    'english
+                Case "2"
+                    mKbnDS = kbnUtil.setKbn("01", "Unpaid", mKbnDS)
+                    mKbnDS = kbnUtil.setKbn("03", "Paid", mKbnDS)
+
                 Case "3"
             End Select
 
