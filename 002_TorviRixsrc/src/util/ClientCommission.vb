@@ -27,11 +27,14 @@ Public Class ClientCommission
             If dsM215_RT_COMMISSION IsNot Nothing _
             AndAlso dsM215_RT_COMMISSION.Tables.Contains("M215_RT_COMMISSION") = True Then
                 ' GetRATE_PRICE_KBN reads only a table named M162_CLIENT_COMM, hence the rename.
-                ' The rename stays on the caller's DataSet, so a later call with the same set no
-                ' longer finds M215_RT_COMMISSION and skips this branch.
-                dsM215_RT_COMMISSION.Tables("M215_RT_COMMISSION").TableName = "M162_CLIENT_COMM"
+                ' The rename is made on a copy of the table, so the caller's DataSet keeps its
+                ' table names.
+                Dim dsRT As New DataSet
+                Dim dtRT As DataTable = dsM215_RT_COMMISSION.Tables("M215_RT_COMMISSION").Copy()
+                dtRT.TableName = "M162_CLIENT_COMM"
+                dsRT.Tables.Add(dtRT)
                 'Ç©Ç»ÇÁÇ∏M162_CLIENT_COMMÇ‡ìKópÇ∑ÇÈÅB
-                GetRATE_PRICE_KBN(dsM215_RT_COMMISSION, DATE_, PRICE_, GOODS_KBN, CARRIER_CD, DEP_PLACE, ARR_PLACE, SEAT_CLASS, FARE_TYPE, BOOKING_CLASS, OPTION_KBN, "", RATE_PRICE_KBN, RATE_PRICE, TAX_RATE, RATE_PRICE_SUB)
+                GetRATE_PRICE_KBN(dsRT, DATE_, PRICE_, GOODS_KBN, CARRIER_CD, DEP_PLACE, ARR_PLACE, SEAT_CLASS, FARE_TYPE, BOOKING_CLASS, OPTION_KBN, "", RATE_PRICE_KBN, RATE_PRICE, TAX_RATE, RATE_PRICE_SUB)
             End If
         End If
 
@@ -74,10 +77,13 @@ Public Class ClientCommission
             'èêãqñ@Ç©ÇÁéÊìæÇ≈Ç´Ç»Ç©Ç¡ÇΩèÍçá
             If dsM215_RT_COMMISSION IsNot Nothing _
             AndAlso dsM215_RT_COMMISSION.Tables.Contains("M215_RT_COMMISSION") = True Then
-                ' Same rename as in the first overload, and it also stays on the caller's DataSet.
-                dsM215_RT_COMMISSION.Tables("M215_RT_COMMISSION").TableName = "M162_CLIENT_COMM"
+                ' Same rename as in the first overload, also made on a copy of the table.
+                Dim dsRT As New DataSet
+                Dim dtRT As DataTable = dsM215_RT_COMMISSION.Tables("M215_RT_COMMISSION").Copy()
+                dtRT.TableName = "M162_CLIENT_COMM"
+                dsRT.Tables.Add(dtRT)
                 'Ç©Ç»ÇÁÇ∏M162_CLIENT_COMMÇ‡ìKópÇ∑ÇÈÅB
-                GetRATE_PRICE_KBN(dsM215_RT_COMMISSION, DATE_, PRICE_, GOODS_KBN, CARRIER_CD, DEP_PLACE, ARR_PLACE, SEAT_CLASS, FARE_TYPE, BOOKING_CLASS, OPTION_KBN, SUP_CD, RATE_PRICE_KBN, RATE_PRICE, TAX_RATE, RATE_PRICE_SUB)
+                GetRATE_PRICE_KBN(dsRT, DATE_, PRICE_, GOODS_KBN, CARRIER_CD, DEP_PLACE, ARR_PLACE, SEAT_CLASS, FARE_TYPE, BOOKING_CLASS, OPTION_KBN, SUP_CD, RATE_PRICE_KBN, RATE_PRICE, TAX_RATE, RATE_PRICE_SUB)
             End If
         End If
 
@@ -132,8 +138,9 @@ Public Class ClientCommission
             'èêãqñ@Ç©ÇÁéÊìæÇ≈Ç´Ç»Ç©Ç¡ÇΩèÍçá
             If dsCommission.Tables.Contains("M215_RT_COMMISSION") = True Then
                 Dim ds As New DataSet
-                ds.Merge(dsCommission.Tables("M215_RT_COMMISSION"))
-                ds.Tables("M215_RT_COMMISSION").TableName = "M162_CLIENT_COMM"
+                Dim dtRT As DataTable = dsCommission.Tables("M215_RT_COMMISSION").Copy()
+                dtRT.TableName = "M162_CLIENT_COMM"
+                ds.Tables.Add(dtRT)
                 'Ç©Ç»ÇÁÇ∏M162_CLIENT_COMMÇ‡ìKópÇ∑ÇÈÅB
                 GetRATE_PRICE_KBN(ds, DATE_, PRICE_, GOODS_KBN, CARRIER_CD, DEP_PLACE, ARR_PLACE, SEAT_CLASS, FARE_TYPE, BOOKING_CLASS, OPTION_KBN, SUP_CD, RATE_PRICE_KBN, RATE_PRICE, TAX_RATE, RATE_PRICE_SUB)
             End If
@@ -234,8 +241,8 @@ Public Class ClientCommission
                     If shoka_matching <> "" Then
                         ' Carrier, departure and arrival are substring tests for this goods type,
                         ' so a row value listing several codes matches any one of them. An empty
-                        ' input matches every filled row value, and the input must not be Nothing.
-                        If shoka_matching.Contains(CARRIER_CD) Then
+                        ' input matches no filled row value.
+                        If CARRIER_CD <> "" AndAlso shoka_matching.Contains(CARRIER_CD) Then
                             nCount = nCount + 1
                         Else
                             bAdd = False
@@ -244,7 +251,7 @@ Public Class ClientCommission
 
                     '01
                     If d_place_matching <> "" Then
-                        If d_place_matching.Contains(DEP_PLACE) Then
+                        If DEP_PLACE <> "" AndAlso d_place_matching.Contains(DEP_PLACE) Then
                             nCount = nCount + 1
                         Else
                             bAdd = False
@@ -253,7 +260,7 @@ Public Class ClientCommission
 
                     '02
                     If a_place_matching <> "" Then
-                        If a_place_matching.Contains(ARR_PLACE) Then
+                        If ARR_PLACE <> "" AndAlso a_place_matching.Contains(ARR_PLACE) Then
                             nCount = nCount + 1
                         Else
                             bAdd = False
