@@ -11,13 +11,15 @@ Public Class DataSetManager
         Try
             ' page is emptied first, so it ends up holding only sourceData's rows.
             page.Clear()
+            ' A missing source leaves page empty.
+            If sourceData Is Nothing Then Exit Sub
 
             Dim rowdata As DataRow
             For Each rowdata In sourceData.Rows
                 page.ImportRow(rowdata)
             Next rowdata
         Catch ex As Exception
-
+            Throw
         End Try
 
     End Sub
