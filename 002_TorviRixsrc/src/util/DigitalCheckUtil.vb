@@ -7,6 +7,9 @@ Namespace util
     ''' </summary>
     Public Class DigitalCheckUtil
 
+        ' Suffix counter shared by all calls; it starts at a random value.
+        Private Shared sidCounter As Integer = New Random().Next(1000)
+
         '-----------------------------------------------------------------------------------------------------------------
         ' 機能　:  デジットチェック　URL生成
         ' 返り値:  デジットチェックURL
@@ -33,10 +36,9 @@ Namespace util
             '内容にミスがあると、500エラーになる。
             '決済端末にて、手動補正すれば、決済完了できるため、同じSIDで再度遷移した場合
             '500エラーで決済できないため、必ず一意のSIDになるように変更。
-            Dim random As New Random(DateTime.Now.Millisecond)
-            ' Next(1000) appends 0 to 999 with no padding, so SID grows by one to three digits.
-            ' The seed is the current millisecond.
-            SID &= random.Next(1000)
+            Dim suffix As Integer = (System.Threading.Interlocked.Increment(sidCounter) And &H7FFFFFFF) Mod 1000
+            ' Each call takes the next counter value, 000 to 999, zero-padded, so SID always grows by three digits.
+            SID &= suffix.ToString("000")
 
             ' Parameter names are fixed by the gateway's query format.
             Dim getUrl As String = "https://www.digitalcheck.jp/settle/settle3/bp3.dll" _
