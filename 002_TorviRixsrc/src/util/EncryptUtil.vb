@@ -91,7 +91,7 @@ Public Class EncryptUtil
     ''' <param name="text"></param>
     ''' <returns></returns>
     Private Function aescbc128_Pad(ByVal text As String) As String
-        Dim blocksize As String = 16 - text.Length Mod 16
+        Dim blocksize As String = 16 - System.Text.Encoding.UTF8.GetByteCount(text) Mod 16
         Dim padding As String = Chr(blocksize)
         Return text & New String(padding, blocksize)
     End Function
@@ -126,7 +126,7 @@ Public Class EncryptUtil
         Dim encryptor As System.Security.Cryptography.ICryptoTransform = algorithm.CreateEncryptor()
         Dim csEncrypt As System.Security.Cryptography.CryptoStream = New System.Security.Cryptography.CryptoStream(msEnc, encryptor, System.Security.Cryptography.CryptoStreamMode.Write)
 
-        Dim plainText As Byte() = System.Text.Encoding.ASCII.GetBytes(aescbc256_Pad(data))
+        Dim plainText As Byte() = System.Text.Encoding.UTF8.GetBytes(aescbc256_Pad(data))
         csEncrypt.Write(plainText, 0, plainText.Length)
         csEncrypt.FlushFinalBlock()
 
@@ -170,7 +170,7 @@ Public Class EncryptUtil
             cs.Write(str, 0, str.Length)
             cs.FlushFinalBlock()
             Dim resultData As Byte() = ms.ToArray()
-            teststring = System.Text.Encoding.ASCII.GetString(resultData, 0, resultData.Length)
+            teststring = System.Text.Encoding.UTF8.GetString(resultData, 0, resultData.Length)
         Finally
             ms.Close()
             cs.Close()
@@ -199,7 +199,7 @@ Public Class EncryptUtil
     ''' <param name="text"></param>
     ''' <returns></returns>
     Private Function aescbc256_Pad(ByVal text As String) As String
-        Dim blocksize As String = 16 - text.Length Mod 16
+        Dim blocksize As String = 16 - System.Text.Encoding.UTF8.GetByteCount(text) Mod 16
         Dim padding As String = Chr(blocksize)
         Return text & New String(padding, blocksize)
     End Function
