@@ -129,7 +129,10 @@ Namespace util
                 End If
                 ' The hotel with the earliest check-in sets the coupon's city and place, matching
                 ' the first-night rule in the remarks.
-                Dim aryHotel As DataRow() = dsRR097.Tables("RES_HOTEL").Select("", "CHECKIN ASC")
+                Dim aryHotel As DataRow() = New DataRow() {}
+                If dsRR097.Tables.Contains("RES_HOTEL") Then
+                    aryHotel = dsRR097.Tables("RES_HOTEL").Select("", "CHECKIN ASC")
+                End If
                 If aryHotel.Length > 0 Then
                     addrsOfficeCode = aryHotel(0).Item("CITY_CD")
                     placeCode = aryHotel(0).Item("GOODS_CD")
@@ -384,9 +387,9 @@ Namespace util
 
             'Add for LorsarixRR
             Dim dep_yyyyMMdd As String = CDate(DEP_TIME).ToString("yyyy/MM/dd")
-            ' Unlike the cutoff check above, this CDate has no Try, so CHECKOUT must parse as a
-            ' date here.
-            Dim checkout_yyyyMMdd As String = CDate(CHECKOUT).ToString("yyyy/MM/dd")
+            ' A CHECKOUT that is empty or not a date leaves checkout_yyyyMMdd empty, so only the
+            ' departure date is checked against the window.
+            Dim checkout_yyyyMMdd As String = If(IsDate(CHECKOUT), CDate(CHECKOUT).ToString("yyyy/MM/dd"), "")
             ' Rejected when either the departure date or the checkout date falls inside the
             ' window.
             If ("2020/12/28" <= dep_yyyyMMdd AndAlso dep_yyyyMMdd <= "2021/01/11") _
@@ -656,7 +659,7 @@ Namespace util
 
             'Add for LorsarixRR
             Dim dep_yyyyMMdd As String = CDate(DEP_TIME).ToString("yyyy/MM/dd")
-            Dim checkout_yyyyMMdd As String = CDate(CHECKOUT).ToString("yyyy/MM/dd")
+            Dim checkout_yyyyMMdd As String = If(IsDate(CHECKOUT), CDate(CHECKOUT).ToString("yyyy/MM/dd"), "")
             If ("2020/12/28" <= dep_yyyyMMdd AndAlso dep_yyyyMMdd <= "2021/01/11") _
                     Or ("2020/12/28" <= checkout_yyyyMMdd AndAlso checkout_yyyyMMdd <= "2021/01/11") Then
                 ErrMsg += String.Format("2020/12/28～2021/1/11 までは対象期間外です (12/14 発表)")
