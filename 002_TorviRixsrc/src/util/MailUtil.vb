@@ -203,8 +203,12 @@ Namespace util
             mailMsg.AlternateViews.Add(alterView)
 
             'メール送信
-            smtpClient.Send(mailMsg)
-            mailMsg.Dispose()
+            Try
+                smtpClient.Send(mailMsg)
+            Finally
+                mailMsg.Dispose()
+                smtpClient.Dispose()
+            End Try
         End Sub
 
         ''' <summary>
@@ -304,6 +308,8 @@ Namespace util
                 End Try
             End If
 
+            mailMsg.Dispose()
+            smtpClient.Dispose()
             Return retError
 
         End Function
