@@ -25,7 +25,8 @@ Public Class MoneyComma
             If money.StartsWith("0") Or money.StartsWith("1") Or money.StartsWith("2") Or
             money.StartsWith("3") Or money.StartsWith("4") Or money.StartsWith("5") Or
             money.StartsWith("6") Or money.StartsWith("7") Or money.StartsWith("8") Or
-            money.StartsWith("9") Then
+            money.StartsWith("9") Or
+            (money.StartsWith("-") AndAlso money.Length > 1 AndAlso "0123456789".Contains(money(1))) Then
                 Return Format(Int(money), "#,##0")
             Else
                 Return "0"
