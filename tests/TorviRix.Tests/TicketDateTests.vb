@@ -29,7 +29,7 @@ Public Class TicketDateTests
     <InlineData("GK", "KE", True, "QK")>
     <InlineData("HK", "OZ", True, "NN")>
     <InlineData("GK", "KE", False, "GK")>
-    <InlineData("GK", "JL", True, Nothing)>
+    <InlineData("GK", "JL", True, "GK")>
     Public Sub MultiSegmentKoreanBookingsChangeStatus(status As String, carrier As String, multi As Boolean, expected As String)
         Assert.Equal(expected, New OverSeasTicketBookingStatus().getBookingStatus(status, carrier, multi))
     End Sub

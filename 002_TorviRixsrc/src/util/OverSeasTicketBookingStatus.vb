@@ -34,7 +34,7 @@ Namespace util
             End If
 
             ' Reached only when MULTI_FL is true and the carrier is neither KE nor OZ.
-            Return Nothing
+            Return BOOKING_STATUS
 
         End Function
 
