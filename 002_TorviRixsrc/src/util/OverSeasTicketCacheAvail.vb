@@ -426,18 +426,19 @@ Public Class OverSeasTicketCacheAvail
         For i = 1 To x
             Dim TimeCacheRows() As DataRow
             TimeCacheRows = dsCache.CACHE_AVAIL.Select("GROUP=" & "'" & i & "'")
+            Dim groupLimt As Integer = segLimt
             ' A two-row group with the same carrier and flight number is one flight number over
-            ' two segments. It sets segLimt to 2, so such a pair passes when the limit given was
-            ' 1.
+            ' two segments. It raises that group's limit to 2, so such a pair passes when the
+            ' limit given was 1.
             If TimeCacheRows.Length = 2 Then
                 If TimeCacheRows(0)("SALES_AIR_COMPANY_CD").Equals(TimeCacheRows(1)("SALES_AIR_COMPANY_CD")) And TimeCacheRows(0)("FLIGHT_NUM").Equals(TimeCacheRows(1)("FLIGHT_NUM")) Then
-                    segLimt = 2
+                    groupLimt = 2
                 End If
             End If
             ' Groups with more rows than segLimt are dropped whole, e.g. with segLimt 2 a
             ' three-segment connection is removed. Group numbers emptied by earlier passes select
             ' no rows and are left alone.
-            If segLimt < TimeCacheRows.Count Then
+            If groupLimt < TimeCacheRows.Count Then
                 For l = 0 To TimeCacheRows.Count - 1
                     TimeCacheRows(l)("DELETE_FLG") = True
                 Next
@@ -750,12 +751,13 @@ Public Class OverSeasTicketCacheAvail
         For i = 1 To x
             Dim TimeCacheRows() As DataRow
             TimeCacheRows = dsCache.CACHE_AVAIL.Select("GROUP=" & "'" & i & "'")
+            Dim groupLimt As Integer = segLimt
             If TimeCacheRows.Length = 2 Then
                 If TimeCacheRows(0)("SALES_AIR_COMPANY_CD").Equals(TimeCacheRows(1)("SALES_AIR_COMPANY_CD")) And TimeCacheRows(0)("FLIGHT_NUM").Equals(TimeCacheRows(1)("FLIGHT_NUM")) Then
-                    segLimt = 2
+                    groupLimt = 2
                 End If
             End If
-            If segLimt < TimeCacheRows.Count Then
+            If groupLimt < TimeCacheRows.Count Then
                 For l = 0 To TimeCacheRows.Count - 1
                     TimeCacheRows(l)("DELETE_FLG") = True
                 Next
