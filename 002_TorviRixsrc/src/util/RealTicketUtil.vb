@@ -302,7 +302,7 @@ Public Class RealTicketUtil
                             isChangeable = True
                         Case "flex"
                             GetFareBasisName = "いま得"
-                            isChangeable = "03"
+                            isChangeable = False
                         Case "freeflex"
                             GetFareBasisName = "たす得"
                             isChangeable = True
@@ -463,14 +463,14 @@ Public Class RealTicketUtil
                     End Select
                 End If
             Case "IJ", "SIJ"
-                If SEAT_CLASS_CD.Equals("Y") Then
+                If SEAT_CLASS_CD.Equals("Y") OrElse SEAT_CLASS_CD.Equals("P") OrElse SEAT_CLASS_CD.Equals("F") Then
                     Select Case FARE_BASIS_CD
                         Case "tokuwari3"
                             GetFareBasisName = "スプリング"
-                            isChangeable = "03"
+                            isChangeable = False
                         Case "tokuwari3_p"
                             GetFareBasisName = "スプリングプラス"
-                            isChangeable = "03"
+                            isChangeable = False
                         Case "normal_f"
                             GetFareBasisName = "ラッキースプリング"
                             isChangeable = "03"
@@ -802,9 +802,9 @@ Public Class RealTicketUtil
 
         GetTicketLimitDays = 1
 
-        ' This pattern matches a digit or an asterisk anywhere in the text. Any digit sends the
+        ' This pattern matches a digit anywhere in the text. Any digit sends the
         ' value down the numeric path.
-        Dim r As New Regex("[*0-9]")
+        Dim r As New Regex("[0-9]")
         Dim mc As Match = r.Match(TICKET_TYPE)
         If mc.Success Then
             ' Every non-digit is removed and the remaining digits are read as one number.
