@@ -34,6 +34,7 @@ Public Class SecureUtil
         Dim encryptor As ICryptoTransform = rijndael.CreateEncryptor()
         Dim encBytes As Byte() = encryptor.TransformFinalBlock(strBytes, 0, strBytes.Length)
         encryptor.Dispose()
+        rijndael.Clear()
 
         '戻り値を変数に格納する
         EncryptString = Convert.ToBase64String(encBytes)
@@ -63,6 +64,7 @@ Public Class SecureUtil
         Dim decryptor As ICryptoTransform = rijndael.CreateDecryptor()
         Dim resultBytes As Byte() = decryptor.TransformFinalBlock(encBytes, 0, encBytes.Length)
         decryptor.Dispose()
+        rijndael.Clear()
 
         '戻り値を変数に格納する
         DecryptString = Encoding.UTF8.GetString(resultBytes)
