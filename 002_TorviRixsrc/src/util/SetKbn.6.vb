@@ -15,8 +15,8 @@ Partial Public Class SetKbn
 
         ' "01" and "02" each give their own list. Any other value, empty included, gives the
         ' merged list. There, codes found in only one list carry a suffix naming that side. For
-        ' example, "11" becomes "セミダブル (国内)" and "9" becomes "ツインまたはダブル (海外)". Codes 2, 0, 1, 3
-        ' and 99 are in both lists and appear unmarked.
+        ' example, "11" becomes "セミダブル (国内)" and "9" becomes "ツインまたはダブル (海外)". Codes 2, 0, 1, 3,
+        ' 5 and 99 are in both lists and appear unmarked.
         Select Case OVERSEAS_DOMESTIC_KBN
             Case "01"
                 ' Calls are made in display order, not code order, and "99" comes last in every
@@ -55,7 +55,7 @@ Partial Public Class SetKbn
                 dt = _kbn.setKbn("6", "ベッドルーム (海外)", dt)
                 dt = _kbn.setKbn("7", "２ベッドルーム (海外)", dt)
                 dt = _kbn.setKbn("8", "３ベッドルーム (海外)", dt)
-                dt = _kbn.setKbn("5", "指定なし (海外)", dt)
+                dt = _kbn.setKbn("5", "指定なし", dt)
                 dt = _kbn.setKbn("11", "セミダブル (国内)", dt)
                 dt = _kbn.setKbn("12", "和室 (国内)", dt)
                 dt = _kbn.setKbn("13", "和洋室 (国内)", dt)
