@@ -453,17 +453,17 @@ Namespace util
 
             Select Case lang
                 Case "1"
-                    DT = _kbn.setKbn("商品内容(タリフ)", "01", DT)
-                    DT = _kbn.setKbn("商品内容(WEB)", "02", DT)
-                    DT = _kbn.setKbn("補足説明", "03", DT)
-                    DT = _kbn.setKbn("代金に含まれるもの", "04", DT)
-                    DT = _kbn.setKbn("現地主催会社", "05", DT)
+                    DT = _kbn.setKbn("01", "商品内容(タリフ)", DT)
+                    DT = _kbn.setKbn("02", "商品内容(WEB)", DT)
+                    DT = _kbn.setKbn("03", "補足説明", DT)
+                    DT = _kbn.setKbn("04", "代金に含まれるもの", DT)
+                    DT = _kbn.setKbn("05", "現地主催会社", DT)
                 Case "2"
-                    DT = _kbn.setKbn("GOODS CONTENTS(TARIFF)", "01", DT)
-                    DT = _kbn.setKbn("GOODS CONTENTS(WEB)", "02", DT)
-                    DT = _kbn.setKbn("SPLMNT EXPLANATION", "03", DT)
-                    DT = _kbn.setKbn("PRICE INCLUDING", "04", DT)
-                    DT = _kbn.setKbn("LOCAL SPONSER", "05", DT)
+                    DT = _kbn.setKbn("01", "GOODS CONTENTS(TARIFF)", DT)
+                    DT = _kbn.setKbn("02", "GOODS CONTENTS(WEB)", DT)
+                    DT = _kbn.setKbn("03", "SPLMNT EXPLANATION", DT)
+                    DT = _kbn.setKbn("04", "PRICE INCLUDING", DT)
+                    DT = _kbn.setKbn("05", "LOCAL SPONSER", DT)
                 Case "3"
             End Select
             Return DT.KBN
