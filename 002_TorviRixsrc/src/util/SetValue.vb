@@ -289,7 +289,7 @@ Public Class SetValue
             MM = "00"
         End If
 
-        Return Date.Parse(YYYYMMDD & " " & HH & ":" & MM)
+        Return Date.Parse(YYYYMMDD).AddHours(Integer.Parse(HH)).AddMinutes(Integer.Parse(MM))
 
     End Function
     ''' <summary>
@@ -374,9 +374,10 @@ Public Class SetValue
     Public Function SetDispDateTime(ByVal value As Object) As String
         Dim res As String = ""
 
+        If value Is Nothing Then Return ""
         Try
             ' This assignment is only a conversion test: a value that cannot become a Date gives
-            ' "". Nothing converts to 0001/01/01, so it is shown as "0001/01/01 00:00", not blank.
+            ' "". Nothing is blanked before this test.
             Dim convertdate As Date = value
         Catch ex As Exception
             Return ""
