@@ -213,10 +213,14 @@ Public Class ZalmenexDataGridView
                     End If
                     ' Numbers are 1-based and follow the displayed position, so after a sort row 0
                     ' still shows "1".
-                    TextRenderer.DrawText(e.Graphics, (e.RowIndex + 1).ToString, _
-                                         Fnt, point, _
-                                         Me.RowHeadersDefaultCellStyle.ForeColor, _
-                                         TextFormatFlags.Right Or TextFormatFlags.VerticalCenter)
+                    Try
+                        TextRenderer.DrawText(e.Graphics, (e.RowIndex + 1).ToString, _
+                                             Fnt, point, _
+                                             Me.RowHeadersDefaultCellStyle.ForeColor, _
+                                             TextFormatFlags.Right Or TextFormatFlags.VerticalCenter)
+                    Finally
+                        If Fnt IsNot Me.RowHeadersDefaultCellStyle.Font Then Fnt.Dispose()
+                    End Try
                 End If
             End If
         Catch ex As Exception
@@ -799,6 +803,7 @@ Public Class ZalmenexDataGridView
     ''' メニュー：Delete（消去）
     ''' </summary>
     Private Sub ctxMenuDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ctxMenuDelete.Click
+        If Me.SelectedRows.Count = 0 Then Return
         Dim selIndex As Integer = Me.SelectedRows(0).Index
         For Each row As DataGridViewRow In Me.SelectedRows
             ' The new-row placeholder is skipped because DataGridView cannot remove it.
