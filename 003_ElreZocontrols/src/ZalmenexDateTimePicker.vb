@@ -175,6 +175,7 @@ Public Class ZalmenexDateTimePicker
         frm.StartPosition = FormStartPosition.Manual
         frm.Location = location
         frm.ShowDialog(Me)
+        frm.Dispose()
         ' ShowDialog blocks until the calendar closes; focus then goes back to the text box.
         Me.zalmenex_dtp_txtDate.Focus()
 
