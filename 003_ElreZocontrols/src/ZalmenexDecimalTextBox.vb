@@ -210,7 +210,10 @@ Public Class ZalmenexDecimalTextBox
         ' becomes "7.5", and "." becomes "".
         MyBase.OnValidating(e)
         Dim converted As Double
-        If Double.TryParse(Text, converted) Then
+        Dim exact As Decimal
+        If Decimal.TryParse(Text, exact) Then
+            Text = exact.ToString("0.############################")
+        ElseIf Double.TryParse(Text, converted) Then
             Text = converted.ToString
         Else
             Text = ""
@@ -266,7 +269,7 @@ Public Class ZalmenexDecimalTextBox
         ElseIf intPeriod < 0 Or Me.SelectionStart <= intPeriod Then
             ' 小数点の有無に関わらず選択位置が小数点以前の場合
             ' 先頭に0を補完する（例："1.23"⇒".23"+BackSpace -> "0.23")
-            If intPeriod = 1 Then
+            If intPeriod = 1 And (Me.SelectionStart > 0 Or Me.SelectionLength > 0) Then
                 Text = "0" & Text.Substring(1)
                 Return False
             End If
@@ -315,14 +318,14 @@ Public Class ZalmenexDecimalTextBox
             Return False
         ElseIf Me.SelectionStart = 0 Then
             ' ポインタがテキスト先頭
-            If _DecimallMaxLength < Text.Length Then
+            If _DecimallMaxLength > 0 And _DecimallMaxLength < Text.Length Then
             Else
                 ' 小数部の場合、テキストに0を補完して"0."と表示
                 Text = "0" & PERIOD & Text
                 Me.SelectionStart = Text.Length
             End If
             Return False
-        ElseIf _IntegralMaxLength < Me.SelectionStart Or _DecimallMaxLength < Text.Length - Me.SelectionStart Then
+        ElseIf (_IntegralMaxLength > 0 And _IntegralMaxLength < Me.SelectionStart) Or (_DecimallMaxLength > 0 And _DecimallMaxLength < Text.Length - Me.SelectionStart) Then
             Return False
         End If
         Return True
@@ -334,11 +337,11 @@ Public Class ZalmenexDecimalTextBox
     ''' <returns>不正な操作の場合false</returns>
     Private Function pushNumericKey(inputChar As Char) As Boolean
         Dim intPeriod As Integer = Text.IndexOf(PERIOD)
-        ' With one integer digit and the caret after it, the length check is skipped, and a
-        ' leading zero there is dropped.
-        If intPeriod = 1 And Me.SelectionStart = 1 Then
+        ' With a single leading zero before the period and the caret after it, the length check is
+        ' skipped, and that zero is dropped so a nonzero digit replaces it.
+        If intPeriod = 1 AndAlso Me.SelectionStart = 1 AndAlso Text.Chars(0).Equals("0"c) Then
             ' 入力値が0の場合のみ小数部が非表示
-            If Text.Chars(0).Equals("0"c) Then
+            If Not inputChar.Equals("0"c) Then
                 ' 初期文字0を削除する
                 Text = Text.Remove(0, 1)
             End If
