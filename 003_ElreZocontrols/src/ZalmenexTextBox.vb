@@ -315,6 +315,10 @@ Public Class ZalmenexTextBox
 
             Case Keys.Back
                 If nPointer > 0 Then
+                    ' A caret just after a literal clears the edit position before that literal.
+                    If maskProvider.IsEditPosition(nPointer - 1) = False Then
+                        nPointer = maskProvider.FindEditPositionFrom(nPointer - 1, False) + 1
+                    End If
                     ' ResetOnSpace is on by default, so replacing with a space clears that
                     ' position instead of storing a space.
                     Call maskProvider.Replace(" ", nPointer - 1)
@@ -425,7 +429,7 @@ Public Class ZalmenexTextBox
     ''' <returns>エラーからtrueを返却する</returns>
     Private Function checkInputChar(inputChar As String) As Boolean
 
-        If _AllowInputCharacter Is Nothing Then
+        If _AllowInputCharacter Is Nothing AndAlso Not _IsCustomAllowInputCharacter Then
             Return False
         End If
 
@@ -440,7 +444,7 @@ Public Class ZalmenexTextBox
         ' matches the whole character.
         regexChar.Append("^")
 
-        For Each allowChar In _AllowInputCharacter
+        For Each allowChar In If(_AllowInputCharacter, New IZalmenexTextBox.InputCharacter() {})
             If regexChar.Length > 1 Then
                 regexChar.Append("|")
             End If
@@ -503,9 +507,6 @@ Public Class ZalmenexTextBox
             ' "[\.]", so its full pattern is "^[0-9]|[\.]+$".
             customChar.Append("[")
             For Each checkChar In CustomAllowInputCharacter
-                If customChar.Length > 1 Then
-                    customChar.Append("|")
-                End If
                 customChar.Append(Regex.Escape(checkChar.ToString))
             Next
             customChar.Append("]")
