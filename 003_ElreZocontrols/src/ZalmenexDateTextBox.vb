@@ -284,7 +284,7 @@ Public Class ZalmenexDateTextBox
                 edittedDate = edittedDate.AddDays(increment)
             End If
 
-            Me.Text = edittedDate.ToString("yyyy/MM/dd")
+            Me.Text = edittedDate.ToString("yyyy'/'MM'/'dd")
             ' The caret goes back to the same index, so repeated presses keep stepping the same
             ' part.
             Me.SelectionStart = position
@@ -292,7 +292,7 @@ Public Class ZalmenexDateTextBox
             ' Only empty text is filled; other text that fails the checks is left as is. Today's
             ' date is selected whole, so the next press steps its day.
             If Me.Text.Length = 0 Then
-                Me.Text = Date.Today.ToString("yyyy/MM/dd")
+                Me.Text = Date.Today.ToString("yyyy'/'MM'/'dd")
                 Me.SelectAll()
             End If
         End If

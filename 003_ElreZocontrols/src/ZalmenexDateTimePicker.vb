@@ -243,13 +243,13 @@ Public Class ZalmenexDateTimePicker
                 edittedDate = edittedDate.AddDays(increment)
             End If
 
-            Me.zalmenex_dtp_txtDate.Text = edittedDate.ToString("yyyy/MM/dd")
+            Me.zalmenex_dtp_txtDate.Text = edittedDate.ToString("yyyy'/'MM'/'dd")
             Me.zalmenex_dtp_txtDate.SelectionStart = position
         Else
             ' Only empty text is filled with today's date; other text that fails the checks is
             ' left as is.
             If Me.zalmenex_dtp_txtDate.Text.Length = 0 Then
-                Me.zalmenex_dtp_txtDate.Text = Date.Today.ToString("yyyy/MM/dd")
+                Me.zalmenex_dtp_txtDate.Text = Date.Today.ToString("yyyy'/'MM'/'dd")
                 Me.zalmenex_dtp_txtDate.SelectAll()
             End If
         End If

@@ -240,12 +240,12 @@ Public Class ZalmenexDataGridViewDateTextBox
                 ' the 31st stepped into a 30-day month becomes the 30th.
                 workDate = workDate.AddMonths(incValue)
             End If
-            Text = workDate.ToString("yyyy/MM/dd")
+            Text = workDate.ToString("yyyy'/'MM'/'dd")
             ' Setting Text moves the caret, so the position is restored to keep stepping the same
             ' field.
             SelectionStart = cursorPosition
         ElseIf Text.Length = 0 Then
-            Text = Date.Today.ToString("yyyy/MM/dd")
+            Text = Date.Today.ToString("yyyy'/'MM'/'dd")
             SelectAll()
         End If
 
