@@ -124,14 +124,18 @@ Namespace src.usaeldatagridview
             ByVal formattedValueTypeConverter As System.ComponentModel.TypeConverter, _
             ByVal valueTypeConverter As System.ComponentModel.TypeConverter) As Object
 
-            ' Text that Double.TryParse accepts is rewritten in Double.ToString form for the
-            ' current culture, for example "1,234.50" becomes "1234.5" under en-US. Anything else,
+            ' Text that Decimal.TryParse accepts is rewritten as plain digits without trailing zeros
+            ' for the current culture, for example "1,234.50" becomes "1234.5" under en-US. Text
+            ' beyond the Decimal range is rewritten in Double.ToString form. Anything else,
             ' including Nothing, becomes an empty string, so bad input clears the cell instead of
             ' raising a parse error.
             Try
-                Dim val As Double
-                If Double.TryParse(formattedValue, val) Then
-                    formattedValue = val.ToString
+                Dim val As Decimal
+                Dim dbl As Double
+                If Decimal.TryParse(formattedValue, System.Globalization.NumberStyles.Float Or System.Globalization.NumberStyles.AllowThousands, System.Globalization.CultureInfo.CurrentCulture, val) Then
+                    formattedValue = val.ToString("0.############################")
+                ElseIf Double.TryParse(formattedValue, dbl) Then
+                    formattedValue = dbl.ToString
                 Else
                     formattedValue = ""
                 End If
