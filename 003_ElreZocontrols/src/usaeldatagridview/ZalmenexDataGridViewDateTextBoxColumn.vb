@@ -30,11 +30,10 @@ Namespace src.usaeldatagridview
                 Return MyBase.CellTemplate
             End Get
             Set(ByVal Value As DataGridViewCell)
-                ' Nothing is accepted. Any other value must be of a type to which a
-                ' ZalmenexDataGridViewDateTextBoxCell can be assigned, otherwise the setter throws
-                ' InvalidCastException.
+                ' Nothing is accepted. Any other value must be a ZalmenexDataGridViewDateTextBoxCell
+                ' or of a type derived from it, otherwise the setter throws InvalidCastException.
                 If Not (Value Is Nothing) AndAlso Not _
-                    Value.GetType.IsAssignableFrom(GetType(ZalmenexDataGridViewDateTextBoxCell)) Then
+                    GetType(ZalmenexDataGridViewDateTextBoxCell).IsAssignableFrom(Value.GetType) Then
 
                     Throw New InvalidCastException("Must be a ZalmenexDataGridViewDateTextBoxCell")
                 End If

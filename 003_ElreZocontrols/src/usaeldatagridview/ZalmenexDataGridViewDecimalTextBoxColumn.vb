@@ -18,11 +18,11 @@ Namespace src.usaeldatagridview
                 Return MyBase.CellTemplate
             End Get
             Set(ByVal value As DataGridViewCell)
-                ' A template whose type cannot be assigned from
+                ' A template whose type cannot be assigned to
                 ' ZalmenexDataGridViewDecimalTextBoxCell throws InvalidCastException. Nothing
                 ' passes through unchanged.
                 If Not value Is Nothing AndAlso _
-                        Not value.[GetType]().IsAssignableFrom(GetType(ZalmenexDataGridViewDecimalTextBoxCell)) Then
+                        Not GetType(ZalmenexDataGridViewDecimalTextBoxCell).IsAssignableFrom(value.[GetType]()) Then
                     Throw New InvalidCastException("Must be a ZalmenexDataGridViewDecimalTextBoxCell")
                 End If
                 MyBase.CellTemplate = value

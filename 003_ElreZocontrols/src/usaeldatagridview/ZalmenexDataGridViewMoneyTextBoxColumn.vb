@@ -29,11 +29,10 @@ Namespace src.usaeldatagridview
                 Return MyBase.CellTemplate
             End Get
             Set(ByVal Value As DataGridViewCell)
-                ' Nothing is accepted. Any other value must be of a type to which a
-                ' ZalmenexDataGridViewMoneyTextBoxCell can be assigned, otherwise the setter
-                ' throws InvalidCastException.
+                ' Nothing is accepted. Any other value must be a ZalmenexDataGridViewMoneyTextBoxCell
+                ' or of a type derived from it, otherwise the setter throws InvalidCastException.
                 If Not (Value Is Nothing) AndAlso Not _
-                    Value.GetType.IsAssignableFrom(GetType(ZalmenexDataGridViewMoneyTextBoxCell)) Then
+                    GetType(ZalmenexDataGridViewMoneyTextBoxCell).IsAssignableFrom(Value.GetType) Then
 
                     Throw New InvalidCastException("Must be a ZalmenexDataGridViewMoneyTextBoxCell")
                 End If
