@@ -64,7 +64,7 @@ Public Class ZalmenexDataGridViewPaste
             Dim tuDataSource As DataSet = CType(CType(bs.DataSource, DataSet).Copy(), DataSet)
             ' Trim drops the trailing line break so it does not become an empty extra row. An
             ' empty clipboard leaves the code at OK and ChangeRowsCount at 0.
-            strClip = Clipboard.GetText().Trim()
+            strClip = Clipboard.GetText().TrimStart(CChar(vbCr), CChar(vbLf)).TrimEnd()
             If Not String.IsNullOrEmpty(strClip) Then
                 ' 處理剪貼分頁資料
                 Dim arrPasteData As ArrayList = Me.setClipboardData(strClip, selectedColumnIndex, dgvColumns)
@@ -105,11 +105,11 @@ Public Class ZalmenexDataGridViewPaste
         Dim clipData As String
         Dim ColumnsCount As Integer = Me.getColumnsCount(dgvColumns)
 
-        ' Splitting on CR leaves each LF at the start of the next line, and the Trim below removes
-        ' it. That Trim also strips tabs, so an empty field at either end of a line is dropped.
-        arrClip = clipboardData.Trim.Split(CChar(vbCr))
+        ' Splitting on CR leaves each LF at the start of the next line, and the trim below removes
+        ' it. Trailing tabs are also stripped, so an empty field at the end of a line is dropped.
+        arrClip = clipboardData.TrimStart(CChar(vbCr), CChar(vbLf)).TrimEnd().Split(CChar(vbCr))
         For Each clipData In arrClip
-            arrClipData = clipData.Trim.Split(CChar(vbTab))
+            arrClipData = clipData.TrimStart(CChar(vbLf)).TrimEnd().Split(CChar(vbTab))
             ' Outside add-row mode, a line wider than the visible columns from the start column is
             ' left out and FormatErr is set. For example, 6 visible columns and start column 4
             ' allow 2 fields.
@@ -162,13 +162,19 @@ Public Class ZalmenexDataGridViewPaste
                 columnIndex = selectedColumnIndex
 
                 For Each strPasteData1D In arrPasteData1D
+                    If columnIndex >= dgvColumns.Count Then
+                        Exit For
+                    End If
                     dgvColumn = dgvColumns(columnIndex)
                     ' Hidden columns are stepped over so that each field lands in the next visible
                     ' column.
-                    While dgvColumn.Visible = False And columnIndex < dgvColumns.Count
+                    While dgvColumn.Visible = False And columnIndex < dgvColumns.Count - 1
                         columnIndex += 1
                         dgvColumn = dgvColumns(columnIndex)
                     End While
+                    If dgvColumn.Visible = False Then
+                        Exit For
+                    End If
 
                     ' And evaluates both checks, and either may rewrite the text before it is
                     ' stored. A rejected field leaves its cell as it was and sets PasteDataErr,
@@ -223,6 +229,11 @@ Public Class ZalmenexDataGridViewPaste
             Dim num As Long
             result = Long.TryParse(inputData, NumberStyles.Any, cultureInfo, num)
             inputData = CStr(num)
+            If result AndAlso typeName = GetType(System.Int32).ToString() Then
+                result = num >= Integer.MinValue AndAlso num <= Integer.MaxValue
+            ElseIf result AndAlso typeName = GetType(Short).ToString() Then
+                result = num >= Short.MinValue AndAlso num <= Short.MaxValue
+            End If
         ElseIf typeName = GetType(System.DateTime).ToString() Then
             Dim dt As DateTime
             result = DateTime.TryParse(inputData, CultureInfo.CurrentCulture, DateTimeStyles.None, dt)
@@ -267,6 +278,7 @@ Public Class ZalmenexDataGridViewPaste
             ' and "1,234.5" passes and becomes "1234.5".
             Dim arrNum() As String = inputData.Split(CChar("."))
             Dim num As Double
+            Dim exact As Decimal
             If arrNum.Length = 1 Or arrNum.Length = 2 Then
                 result = True
             Else
@@ -275,7 +287,7 @@ Public Class ZalmenexDataGridViewPaste
             If result = True Then
                 Dim cultureInfo As CultureInfo = CultureInfo.CurrentCulture
                 result = Double.TryParse(inputData, NumberStyles.Any, cultureInfo, num)
-                inputData = CStr(num)
+                inputData = If(Decimal.TryParse(inputData, NumberStyles.Any, cultureInfo, exact), exact.ToString("0.############################"), CStr(num))
             End If
 
             ' 檢查 decimal 的 integer and decimal length
@@ -302,7 +314,7 @@ Public Class ZalmenexDataGridViewPaste
             Dim gridMoneyColumn As ZalmenexDataGridViewMoneyTextBoxColumn = DirectCast(gridColumn, ZalmenexDataGridViewMoneyTextBoxColumn)
 
             If result = True Then
-                Dim num As Integer
+                Dim num As Long
                 Dim cultureInfo As CultureInfo = CultureInfo.CurrentCulture
                 ' Only whole amounts pass, with the culture's currency symbol and group separators
                 ' allowed. "1,200" becomes "1200", while "12.50" is refused.
