@@ -156,12 +156,11 @@ Namespace src.usaeldatagridview
         Protected Overrides Function SetValue(ByVal rowIndex As Integer, _
             ByVal value As Object) As Boolean
 
-            ' When checking is on, value must not be Nothing, because calling ToString on Nothing
-            ' throws.
+            ' When checking is on, a value of Nothing is checked as empty text.
             If _TextBoxProperty.IsValidateCheck Then
                 ' The result is ignored. The check only marks the cell, and the value is still
                 ' stored.
-                checkUnderLength(value.ToString())
+                checkUnderLength(Convert.ToString(value))
             End If
 
             Return MyBase.SetValue(rowIndex, value)
@@ -185,9 +184,11 @@ Namespace src.usaeldatagridview
                 If value.Length < _TextBoxProperty.MinLength And _
                     value.Length > 0 Then
 
-                    ' The current back color is saved so that it can be restored once the input is
-                    ' long enough.
-                    _backColor = Me.Style.BackColor()
+                    ' The current back color is saved, unless the cell is already pink, so that it
+                    ' can be restored once the input is long enough.
+                    If Me.Style.BackColor() <> Color.Pink Then
+                        _backColor = Me.Style.BackColor()
+                    End If
                     Me.Style.BackColor = Color.Pink
                     ' The grid shows an error icon with this text when ShowCellErrors is on.
                     Me.ErrorText = String.Format("入力文字が規定文字数（{0}文字）に達していません", _
