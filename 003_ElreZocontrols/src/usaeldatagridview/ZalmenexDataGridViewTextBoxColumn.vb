@@ -34,11 +34,11 @@ Namespace src.usaeldatagridview
                 Return MyBase.CellTemplate
             End Get
             Set(ByVal Value As DataGridViewCell)
-                ' Nothing is accepted. Any other value must be of a type to which a
-                ' ZalmenexDataGridViewTextBoxCell can be assigned, otherwise the setter throws
+                ' Nothing is accepted. Any other value must be a ZalmenexDataGridViewTextBoxCell
+                ' or of a type derived from it, otherwise the setter throws
                 ' InvalidCastException.
                 If Not (Value Is Nothing) AndAlso Not _
-                    Value.GetType.IsAssignableFrom(GetType(ZalmenexDataGridViewTextBoxCell)) Then
+                    GetType(ZalmenexDataGridViewTextBoxCell).IsAssignableFrom(Value.GetType) Then
 
                     Throw New InvalidCastException("Must be a ZalmenexDataGridViewTextBoxCell")
                 End If
