@@ -191,6 +191,8 @@ Public Class GridTests
     <InlineData("q" & vbTab & "7", "PasteEnd OK")>
     <InlineData("q" & vbTab & "7" & vbTab & "9", "PasteError FormatErr")>
     <InlineData("toolong", "PasteError PasteDataErr")>
+    <InlineData(vbTab & "x", "PasteError PasteDataErr")>
+    <InlineData("q" & vbTab & "99999999999", "PasteError PasteDataErr")>
     <InlineData("b", "PasteError DataDuplicateErr")>
     <InlineData("p" & vbCr & "q" & vbCr & "r", "PasteError OthersErr")>
     Public Sub GridPasteIntoCellsReportsResultCode(clip As String, expected As String)
@@ -241,6 +243,7 @@ Public Class GridTests
     <Theory>
     <InlineData(1, "240229", "2024/02/29")>
     <InlineData(3, "007.50", "7.5")>
+    <InlineData(3, "12345678901234567890.5", "12345678901234567890.5")>
     <InlineData(3, "abc", "")>
     Public Sub GridCellsParseTypedText(column As Integer, typed As String, expected As String)
         Assert.Equal(expected, Parsed(column, typed))
@@ -264,9 +267,12 @@ Public Class GridTests
         Dim grid = KindsRow("1")
         Assert.Equal(Color.Pink, grid(0, 0).Style.BackColor)
         Assert.NotEmpty(grid(0, 0).ErrorText)
+        grid(0, 0).Value = "2"
         grid(0, 0).Value = ""
         Assert.Equal(Color.Empty, grid(0, 0).Style.BackColor)
         Assert.Empty(grid(0, 0).ErrorText)
+        grid(0, 0).Value = Nothing
+        Assert.Null(grid(0, 0).Value)
     End Sub
 
     ''' <summary>

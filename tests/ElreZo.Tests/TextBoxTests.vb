@@ -158,6 +158,9 @@ Public Class TextBoxTests
         Dim box = Shown(New ZalmenexDecimalTextBox With {.IntegralMaxLength = 3, .DecimallMaxLength = 2})
         Type(box, "12345.6789a")
         Assert.Equal("123.67", box.Text)
+        Dim unlimited = Shown(New ZalmenexDecimalTextBox)
+        Type(unlimited, "12.5")
+        Assert.Equal("12.5", unlimited.Text)
     End Sub
 
     ''' <summary>"~" stands for the Delete key, ChrW(8) for Backspace.</summary>
@@ -168,6 +171,8 @@ Public Class TextBoxTests
     <InlineData("0.5", 1, "3", "3.5")>
     <InlineData("1.2", 3, ChrW(8), "1")>
     <InlineData("5.25", 1, ChrW(8), "0.25")>
+    <InlineData("5.25", 0, ChrW(8), "5.25")>
+    <InlineData("0.5", 1, "0", "0.5")>
     <InlineData("12.", 3, "~", "12")>
     <InlineData("1.25", 1, "~", "1.5")>
     <InlineData("5.25", 0, "~", "0.25")>
@@ -182,6 +187,7 @@ Public Class TextBoxTests
 
     <Theory>
     <InlineData("007.50", "7.5")>
+    <InlineData("12345678901234567890.5", "12345678901234567890.5")>
     <InlineData(".", "")>
     Public Sub DecimalBoxNormalisesOnLeave(text As String, expected As String)
         Dim box = Shown(New ZalmenexDecimalTextBox With {.Text = text}, other)
