@@ -88,6 +88,8 @@ Public Class AddressTests
         Assert.Matches("^https://www\.digitalcheck\.jp/settle/settle3/bp3\.dll\?IP=IP1&SID=S1\d{1,3}&NAME1=%8eR%93c&NAME2=%91%be%98Y&", url)
         Assert.EndsWith("&ADR1=%93%8c%8b%9e&ADR2=1-1&TEL=0312345678&MAIL=a@example.com&FUKA=F&N1=%83c%83A%81%5b" &
                         "&K1=5000&KIGEN=20240701&RT=1&OKURL=http://ok", url)
+        Dim urls = Enumerable.Range(0, 20).Select(Function(i) New DigitalCheckUtil().createGetUrl("IP1", "S1", "", "", "", "", "", "", "", "", "", "", "", "", "", "", "", "")).ToList()
+        Assert.Equal(20, urls.Distinct().Count())
     End Sub
 
 End Class

@@ -44,6 +44,7 @@ Public Class CommissionTests
     <InlineData("NH", "MM", "", -1500)>
     <InlineData("NH", "", "", -2800)>
     <InlineData("QF", "M", "", -1500)>
+    <InlineData("", "M", "", -1500)>
     Public Sub AirRulesMatchCarrierBookingClassAndSupplier(carrier As String, booking As String, supCd As String, expected As Decimal)
         Dim comm = New ClientCommission().GetPrice(SetOf(RuleTable("M162_CLIENT_COMM")), "RT01", "2024/07/01", 50000, "01", carrier, "HND", "CTS", "Y", "F1", booking, "", supCd)
 
@@ -80,6 +81,7 @@ Public Class CommissionTests
 
         Assert.Equal(-2500D, supplier.GetPrice(rules, "RT01", "2024/07/01", 50000, "01", "NH", "HND", "CTS", "Y", "F1", "M", ""))
         Assert.Equal(-1000D, supplier.GetPrice(rules, "RT01", "2024/07/01", 50000, "01", "NH", "HND", "CTS", "Y", "F1", "M", "S1", "S1"))
+        Assert.Equal(-1500D, supplier.GetPrice(rules, "RT01", "2024/07/01", 50000, "01", "", "HND", "CTS", "Y", "F1", "M", ""))
         Assert.Equal(-400D, supplier.GetPrice(rules, "RT01", "2024/07/01", 50000, "02", "", "", "CTS", "", "", "", ""))
         Assert.Equal(0D, supplier.GetPrice(New DataSet, "RT01", "2024/07/01", 50000, "01", "NH", "HND", "CTS", "Y", "F1", "M", ""))
     End Sub
@@ -320,6 +322,10 @@ Public Class CommissionTests
         Dim coupon = booking.Tables("RES_OPTION").Rows(0)
         Assert.Equal({"地域限定クーポン", "2020/11/01 15:00", "C1", "1"}, {coupon("GOODS_NM"), coupon("DATE"), coupon("CITY_CD"), orders.Select("ACCOUNT_TYPE_CD = 'C01'")(0)("GOODS_SEQ")})
         Assert.StartsWith("※電子地域共通クーポン", CStr(coupon("REMARKS")))
+
+        booking.Tables.Remove("RES_HOTEL")
+        Call New GoToTravel().Calc("RT01", booking, t(0), Accounts(), t(1), err, t(2))
+        Assert.Equal(1, booking.Tables("RES_OPTION").Rows.Count)
     End Sub
 
     <Fact>
@@ -354,6 +360,7 @@ Public Class CommissionTests
     <InlineData("", "C1,T1", "2020/09/20", "2020/09/22", "(都市コード : T1)")>
     <InlineData("", "C9", "2020/09/20", "2020/09/22", "(都市コード : C9)")>
     <InlineData("13", "T1", "2020/10/01", "2020/10/03", Nothing)>
+    <InlineData("13", "T1", "2020/10/01", "", Nothing)>
     <InlineData("", "C1", "2021/01/30", "2021/02/02", "(チェックアウト日は2/1までが対象)")>
     <InlineData("", "C1", "2020/12/20", "2020/12/28", "2020/12/28～2021/1/11 までは対象期間外です")>
     Public Sub IneligibleTripsLoseTheSubsidyLineAndSayWhy(prefecture As String, cities As String, dep As String, checkout As String, reason As String)

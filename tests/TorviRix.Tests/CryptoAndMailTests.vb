@@ -13,6 +13,7 @@ Public Class CryptoAndMailTests
     <InlineData("hello world")>
     <InlineData("0123456789abcdef")>
     <InlineData("")>
+    <InlineData("予約番号 R1")>
     Public Sub AesCbcDecryptsWhatItEncrypted(data As String)
         Dim aes As New EncryptUtil
 

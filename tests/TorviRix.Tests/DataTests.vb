@@ -46,6 +46,7 @@ Public Class DataTests
         Assert.Equal({"1", "2"}, page.AsEnumerable().Select(Function(r) r("A")))
         Call New DataSetManager().ImportData(page, Nothing)
         Assert.Empty(page.Rows)
+        Assert.ThrowsAny(Of Exception)(Sub() Call New DataSetManager().ImportData(Table("P", "A:I"), Table("S", "A", {"x"})))
     End Sub
 
     <Fact>
@@ -79,7 +80,7 @@ Public Class DataTests
         Assert.Equal(New Integer?() {2, Nothing}, prices.Select(Function(p) p.MIN_NUM))
         Assert.True(oil(0).IN_OUT_FLG)
         Assert.Equal(500, oil(0).ADT_TARIFF_MIN)
-        Assert.False(tickets.Columns.Contains("RT_CD"))
+        Assert.Equal("RT01", DTOUtil.getListFromDateTable_PACKAGE_TICKET(tickets)(0).RT_CD)
         Assert.Equal(1, tickets.Rows(0)("SEQ"))
         Assert.Equal(1, DTOUtil.getDataTableFromListDTO(oil).Rows.Count)
     End Sub
@@ -95,6 +96,7 @@ Public Class DataTests
         Assert.Equal("DataRow():不一致", DTOUtil.isEqualDataRowsResultMessage(a, c.Take(1).ToArray()))
         Assert.Equal("DataRow():データ0件", DTOUtil.isEqualDataRowsResultMessage({}, c))
         Assert.Equal("DataRow():一致", DTOUtil.isEqualDataRowsResultMessage({}, {}))
+        Assert.Equal("DataRow():不一致", DTOUtil.isEqualDataRowsResultMessage(a.Take(1).ToArray(), Table("N", "K,V:T", {"x", DBNull.Value}).Select()))
     End Sub
 
     <Fact>
