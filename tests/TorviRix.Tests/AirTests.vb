@@ -83,6 +83,9 @@ Public Class AirTests
 
         Assert.Empty(cache.AvailSet(Answer(Outbound), "Y", "", Flights("AB 100"), Connects(), Today, True, 1).Rows)
         Assert.Equal(2, cache.AvailSet(sameFlight, "Y", "", Flights("AB 100"), Connects(), Today, True, 1).Rows.Count)
+        Dim thenConnection = Answer("1|AB|100|false|2024-07-01T10:00|2024-07-01T14:00|Y9", "2|AB|100|true|2024-07-01T16:00|2024-07-02T09:00|Y9",
+                                    "3|CD|300|false|2024-07-01T11:00|2024-07-01T15:00|Y9", "4|CD|400|true|2024-07-01T17:00|2024-07-02T08:00|Y9")
+        Assert.Equal(2, cache.AvailSet(thenConnection, "Y", "", Flights("AB 100", "CD 300"), Connects(), Today, True, 1).Rows.Count)
     End Sub
 
     <Theory>
@@ -113,6 +116,8 @@ Public Class AirTests
     <InlineData("tokuwari3_p", "MM", "バリューピーチ", "Y", True)>
     <InlineData("tokuwari7", "FDA", "tokuwari7", "Y", True)>
     <InlineData("normal_j", "ZZ", "normal_j", "J", True)>
+    <InlineData("flex", "SKY", "いま得", "Y", False)>
+    <InlineData("tokuwari3_p", "SIJ", "スプリングプラス", "P", False)>
     Public Sub FareBasisNameDependsOnCarrierAndClass(code As String, carrier As String, name As String, seat As String, changeable As Boolean)
         Dim seatClass = ""
         Dim isChangeable = True
@@ -161,6 +166,7 @@ Public Class AirTests
     <InlineData("a1b2", 12)>
     <InlineData("FreeFlex", 3)>
     <InlineData("normal", 1)>
+    <InlineData("*", 1)>
     Public Sub TicketLimitDaysComeFromTheDigits(code As String, days As Integer)
         Assert.Equal(days, New RealTicketUtil().GetTicketLimitDays(code))
     End Sub
@@ -170,6 +176,7 @@ Public Class AirTests
     <InlineData("KE", "(スカイチーム)")>
     <InlineData("FR", "(LCC)")>
     <InlineData("ZZ", "非加盟")>
+    <InlineData("", "非加盟")>
     Public Sub AllianceIsTheFirstListHoldingTheCarrier(carrier As String, label As String)
         Assert.Equal(label, New AirUtil().getAlience(carrier))
     End Sub

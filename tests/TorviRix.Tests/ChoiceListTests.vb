@@ -32,6 +32,9 @@ Public Class ChoiceListTests
         Assert.Equal("0,1,2", Codes(ticket.setMILLAGE_KBN("", False, "1")))
         Assert.Equal("0,1,2", Codes(ticket.setMILLAGE_KBN("", False, "2")))
         Assert.Equal("NO MILLAGE", ticket.setMILLAGE_KBN("", False, "2")(0).TEXT)
+        Assert.Equal("01,03", Codes(New M189_ACCOUNTING_RECEIPT_PAY_KBN().SetRECEIPT_PAY_STS("", False, "2")))
+        Assert.Equal("1,2,3,4,5,6,7,8", Codes(New M017_GOODS_KBN().SetAUTHENTICATION_KBN("", False, "2")))
+        Assert.Equal("01,02,03,04,05", Codes(kbn.setCONTENTS_KBN(False, "2")))
     End Sub
 
     <Theory>
@@ -49,6 +52,7 @@ Public Class ChoiceListTests
     <InlineData("01", "ツインまたはダブル", False)>
     <InlineData("02", "セミダブル", False)>
     <InlineData("", "セミダブル (国内)", True)>
+    <InlineData("", "指定なし", True)>
     Public Sub RoomTypesFollowTheOverseasOrDomesticKind(kind As String, label As String, hasBoth As Boolean)
         Dim dt = kbn.SetROOM_TYPE_KBN("RT01", False, "2", kind)
 

@@ -84,7 +84,7 @@ Public Class FormattingTests
         Assert.Equal("1,234.50", sv.Price(1234.5, "USD"))
         Assert.Equal("1,235", sv.Price(1234.5, ""))
         Assert.Equal("-", New MoneyComma().add("0", "-"))
-        Assert.Equal("0", New MoneyComma().add("-5", ""))
+        Assert.Equal("-5", New MoneyComma().add("-5", ""))
     End Sub
 
     <Fact>
@@ -102,6 +102,7 @@ Public Class FormattingTests
         Assert.Equal("", sv.setDispDate("1900/01/01 0:00:00"))
         Assert.Equal("2024/07/01 09:05", sv.SetDispDateTime("2024/07/01 9:05"))
         Assert.Equal("", sv.SetDispDateTime("abc"))
+        Assert.Equal("", sv.SetDispDateTime(Nothing))
         Assert.Equal("", sv.setNothingValue(DBNull.Value))
         Assert.False(New CheckValue().isValid(DBNull.Value))
         Assert.Equal("", sv.SetRowValue(row, "MISSING"))
@@ -119,6 +120,7 @@ Public Class FormattingTests
         Assert.Equal("2024/7/5(Fri)", sv.SetDateEN("2024/07/05", True))
         Assert.Equal(New Date(2024, 7, 5, 9, 3, 0), sv.SetDateTIme("2024/07/05", "09", "03"))
         Assert.Equal(New Date(1900, 1, 1), sv.SetDateTIme("2024/7/5", "", "75"))
+        Assert.Equal(New Date(2024, 7, 6, 0, 0, 0), sv.SetDateTIme("2024/07/05", "24", "00"))
     End Sub
 
     <Fact>
