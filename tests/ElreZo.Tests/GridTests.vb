@@ -4,7 +4,7 @@ Imports InputCharacter = ElreZo.controls.src.usaeltextbox.IZalmenexTextBox.Input
 Imports GridUI = ElreZo.controls.ZalmenexDataGridView.ZalmenexDataGridViewUI
 Imports PasteResult = ElreZo.controls.src.usaeldatagridview.ZalmenexDataGridViewPaste.PasteResult
 
-''' <summary>Jobs 8 to 10: the themed grid and its menu, grid paste, and the grid columns.</summary>
+''' <summary>The themed grid and its menu, grid paste, and the grid columns.</summary>
 Public Class GridTests
     Inherits UiTest
 

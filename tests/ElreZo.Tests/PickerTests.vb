@@ -1,6 +1,6 @@
 Imports ElreZo.controls
 
-''' <summary>Jobs 5 to 7: the date picker, the three-month calendar and the two buttons.</summary>
+''' <summary>The date picker, the three-month calendar and the two buttons.</summary>
 Public Class PickerTests
     Inherits UiTest
 

@@ -4,7 +4,7 @@ Imports InputCharacter = ElreZo.controls.src.usaeltextbox.IZalmenexTextBox.Input
 Imports YearRule = ElreZo.controls.src.common.ConvertToDateFormat.ComplementYear
 Imports YearUnit = ElreZo.controls.src.common.ConvertToDateFormat.ComplementYearUnit
 
-''' <summary>Jobs 1 to 4: ZalmenexTextBox, its masks, ZalmenexDateTextBox and ZalmenexDecimalTextBox.</summary>
+''' <summary>ZalmenexTextBox, its masks, ZalmenexDateTextBox and ZalmenexDecimalTextBox.</summary>
 Public Class TextBoxTests
     Inherits UiTest
 

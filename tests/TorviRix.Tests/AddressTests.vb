@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Text.RegularExpressions
 Imports TorviRix.src.util
 
-''' <summary>Jobs 3 to 5: install and config paths, domains, report URLs and the payment URL.</summary>
+''' <summary>Install and config paths, domains, report URLs and the payment URL.</summary>
 Public Class AddressTests
     Inherits TestBase
 

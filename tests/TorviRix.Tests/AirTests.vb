@@ -1,4 +1,4 @@
-''' <summary>Jobs 11 and 13: the air availability cache and the domestic air codes.</summary>
+''' <summary>The air availability cache and the domestic air codes.</summary>
 Public Class AirTests
     Inherits TestBase
 

@@ -1,6 +1,6 @@
 Imports TorviRix.src.kbn
 
-''' <summary>Job 1: the choice lists (code and label) filled by lang and allflg.</summary>
+''' <summary>The choice lists (code and label) filled by lang and allflg.</summary>
 Public Class ChoiceListTests
     Inherits TestBase
 

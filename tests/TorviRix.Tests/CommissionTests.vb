@@ -1,6 +1,6 @@
 Imports TorviRix.src.est
 
-''' <summary>Job 15: client and supplier commissions, discounts (all three entry points) and the Go To subsidy.</summary>
+''' <summary>Client and supplier commissions, discounts (all three entry points) and the Go To subsidy.</summary>
 Public Class CommissionTests
     Inherits TestBase
 

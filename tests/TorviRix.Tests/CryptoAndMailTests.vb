@@ -5,7 +5,7 @@ Imports System.Security.Cryptography
 Imports System.Text
 Imports System.Threading.Tasks
 
-''' <summary>Jobs 6 and 7: encryption round trips, and mail sent to an SMTP listener on loopback.</summary>
+''' <summary>Encryption round trips, and mail sent to an SMTP listener on loopback.</summary>
 Public Class CryptoAndMailTests
     Inherits TestBase
 

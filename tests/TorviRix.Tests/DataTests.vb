@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Text.RegularExpressions
 Imports TorviRix.src.dto
 
-''' <summary>Jobs 8 to 10: XML/JSON/DataSet, DTOs, SELECT text, language labels and the exception log.</summary>
+''' <summary>XML/JSON/DataSet, DTOs, SELECT text, language labels and the exception log.</summary>
 Public Class DataTests
     Inherits TestBase
 

@@ -1,4 +1,4 @@
-''' <summary>Job 2: value formatting (SetValue, MoneyComma, WeekString and the small helpers).</summary>
+''' <summary>Value formatting (SetValue, MoneyComma, WeekString and the small helpers).</summary>
 Public Class FormattingTests
     Inherits TestBase
 

@@ -1,4 +1,4 @@
-''' <summary>Jobs 12 and 14: overseas ticket calendar, limits, classes, status and names; business days.</summary>
+''' <summary>Overseas ticket calendar, limits, classes, status and names; business days.</summary>
 Public Class TicketDateTests
     Inherits TestBase
 

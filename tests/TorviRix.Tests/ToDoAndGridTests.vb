@@ -1,6 +1,6 @@
 Imports ElreZo.controls.src.usaeldatagridview
 
-''' <summary>Jobs 16 and 17: ToDo rows from their rules, and 003's columns added to a grid.</summary>
+''' <summary>ToDo rows from their rules, and 003's columns added to a grid.</summary>
 Public Class ToDoAndGridTests
     Inherits TestBase
 
