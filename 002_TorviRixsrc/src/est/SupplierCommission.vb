@@ -73,9 +73,9 @@ Namespace est
             ' 2500. "02" takes RATE_PRICE as a fixed amount whatever PRICE_ is. Any other code
             ' leaves COMM at 0.
             If RATE_PRICE_KBN = "01" Then
-                COMM = PRICE_ * (DirectCast(RATE_PRICE, Decimal) / 100)
+                COMM = PRICE_ * (RATE_PRICE / 100)
             ElseIf RATE_PRICE_KBN = "02" Then
-                COMM = DirectCast(RATE_PRICE, Decimal)
+                COMM = RATE_PRICE
             End If
 
             ' The sign is flipped, so a commission of 2500 is returned as -2500.
@@ -140,9 +140,9 @@ Namespace est
 
             ' This calculation and the sign flip below must stay identical to the other overload.
             If RATE_PRICE_KBN = "01" Then
-                COMM = PRICE_ * (DirectCast(RATE_PRICE, Decimal) / 100)
+                COMM = PRICE_ * (RATE_PRICE / 100)
             ElseIf RATE_PRICE_KBN = "02" Then
-                COMM = DirectCast(RATE_PRICE, Decimal)
+                COMM = RATE_PRICE
             End If
 
             Return -COMM
