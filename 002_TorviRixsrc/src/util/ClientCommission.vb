@@ -8,6 +8,18 @@ Public Class ClientCommission
     Dim _set As New SetValue
 
     ''' <summary>
+    ''' A new DataSet holding a copy of the M215_RT_COMMISSION table under the name
+    ''' M162_CLIENT_COMM, so the caller's DataSet keeps its table names.
+    ''' </summary>
+    Private Shared Function CopyRtCommissionAsClientComm(ByVal ds As DataSet) As DataSet
+        Dim dtRT As DataTable = ds.Tables("M215_RT_COMMISSION").Copy()
+        dtRT.TableName = "M162_CLIENT_COMM"
+        Dim dsRT As New DataSet
+        dsRT.Tables.Add(dtRT)
+        Return dsRT
+    End Function
+
+    ''' <summary>
     ''' This variant has no supplier. SUP_CD is passed as "", so any rate row that names a supplier
     ''' is rejected.
     ''' </summary>
@@ -26,15 +38,9 @@ Public Class ClientCommission
             'èêãqñ@Ç©ÇÁéÊìæÇ≈Ç´Ç»Ç©Ç¡ÇΩèÍçá
             If dsM215_RT_COMMISSION IsNot Nothing _
             AndAlso dsM215_RT_COMMISSION.Tables.Contains("M215_RT_COMMISSION") = True Then
-                ' GetRATE_PRICE_KBN reads only a table named M162_CLIENT_COMM, hence the rename.
-                ' The rename is made on a copy of the table, so the caller's DataSet keeps its
-                ' table names.
-                Dim dsRT As New DataSet
-                Dim dtRT As DataTable = dsM215_RT_COMMISSION.Tables("M215_RT_COMMISSION").Copy()
-                dtRT.TableName = "M162_CLIENT_COMM"
-                dsRT.Tables.Add(dtRT)
+                ' GetRATE_PRICE_KBN reads only a table named M162_CLIENT_COMM, hence the renamed copy.
                 'Ç©Ç»ÇÁÇ∏M162_CLIENT_COMMÇ‡ìKópÇ∑ÇÈÅB
-                GetRATE_PRICE_KBN(dsRT, DATE_, PRICE_, GOODS_KBN, CARRIER_CD, DEP_PLACE, ARR_PLACE, SEAT_CLASS, FARE_TYPE, BOOKING_CLASS, OPTION_KBN, "", RATE_PRICE_KBN, RATE_PRICE, TAX_RATE, RATE_PRICE_SUB)
+                GetRATE_PRICE_KBN(CopyRtCommissionAsClientComm(dsM215_RT_COMMISSION), DATE_, PRICE_, GOODS_KBN, CARRIER_CD, DEP_PLACE, ARR_PLACE, SEAT_CLASS, FARE_TYPE, BOOKING_CLASS, OPTION_KBN, "", RATE_PRICE_KBN, RATE_PRICE, TAX_RATE, RATE_PRICE_SUB)
             End If
         End If
 
@@ -77,13 +83,8 @@ Public Class ClientCommission
             'èêãqñ@Ç©ÇÁéÊìæÇ≈Ç´Ç»Ç©Ç¡ÇΩèÍçá
             If dsM215_RT_COMMISSION IsNot Nothing _
             AndAlso dsM215_RT_COMMISSION.Tables.Contains("M215_RT_COMMISSION") = True Then
-                ' Same rename as in the first overload, also made on a copy of the table.
-                Dim dsRT As New DataSet
-                Dim dtRT As DataTable = dsM215_RT_COMMISSION.Tables("M215_RT_COMMISSION").Copy()
-                dtRT.TableName = "M162_CLIENT_COMM"
-                dsRT.Tables.Add(dtRT)
                 'Ç©Ç»ÇÁÇ∏M162_CLIENT_COMMÇ‡ìKópÇ∑ÇÈÅB
-                GetRATE_PRICE_KBN(dsRT, DATE_, PRICE_, GOODS_KBN, CARRIER_CD, DEP_PLACE, ARR_PLACE, SEAT_CLASS, FARE_TYPE, BOOKING_CLASS, OPTION_KBN, SUP_CD, RATE_PRICE_KBN, RATE_PRICE, TAX_RATE, RATE_PRICE_SUB)
+                GetRATE_PRICE_KBN(CopyRtCommissionAsClientComm(dsM215_RT_COMMISSION), DATE_, PRICE_, GOODS_KBN, CARRIER_CD, DEP_PLACE, ARR_PLACE, SEAT_CLASS, FARE_TYPE, BOOKING_CLASS, OPTION_KBN, SUP_CD, RATE_PRICE_KBN, RATE_PRICE, TAX_RATE, RATE_PRICE_SUB)
             End If
         End If
 
@@ -137,12 +138,8 @@ Public Class ClientCommission
         If bRet = False Then
             'èêãqñ@Ç©ÇÁéÊìæÇ≈Ç´Ç»Ç©Ç¡ÇΩèÍçá
             If dsCommission.Tables.Contains("M215_RT_COMMISSION") = True Then
-                Dim ds As New DataSet
-                Dim dtRT As DataTable = dsCommission.Tables("M215_RT_COMMISSION").Copy()
-                dtRT.TableName = "M162_CLIENT_COMM"
-                ds.Tables.Add(dtRT)
                 'Ç©Ç»ÇÁÇ∏M162_CLIENT_COMMÇ‡ìKópÇ∑ÇÈÅB
-                GetRATE_PRICE_KBN(ds, DATE_, PRICE_, GOODS_KBN, CARRIER_CD, DEP_PLACE, ARR_PLACE, SEAT_CLASS, FARE_TYPE, BOOKING_CLASS, OPTION_KBN, SUP_CD, RATE_PRICE_KBN, RATE_PRICE, TAX_RATE, RATE_PRICE_SUB)
+                GetRATE_PRICE_KBN(CopyRtCommissionAsClientComm(dsCommission), DATE_, PRICE_, GOODS_KBN, CARRIER_CD, DEP_PLACE, ARR_PLACE, SEAT_CLASS, FARE_TYPE, BOOKING_CLASS, OPTION_KBN, SUP_CD, RATE_PRICE_KBN, RATE_PRICE, TAX_RATE, RATE_PRICE_SUB)
             End If
         End If
 
