@@ -171,15 +171,22 @@ Public Class CommissionTests
         Assert.Equal("割引", ds.Tables("RES_ORDER_DATA").Select("ACCOUNT_TYPE_CD = 'D01'")(0)("ACCOUNT_TYPE_NM"))
         Assert.Equal("", err)
         Assert.Equal(2, orders.Rows.Count)
+
+        ' A whole-stay rate is taken once, however many nights the booking has.
+        ds = New DiscountUtil().Calc("RT01", "S", "K", "G", "01", "2024/06/01", "1030", "2024/07/01", "2024/07/01", "2024/07/04",
+                                    2, 0, 0, "", "", "", passengers, OrderLines("02|H01|2|10000"), "C1", Classes(""), Accounts(), err)
+        Assert.Equal("2|-1000|99|True|C1", Line(ds.Tables("RES_ORDER_DATA"), "D01"))
     End Sub
 
     <Theory>
     <InlineData("AGE_FROM=60;DISCOUNT_RATE_PRICE_KBN=02;DISCOUNT_VALUE=500", "1|-500|99|True|C1")>
     <InlineData("AGE_FROM=60", Nothing)>
     <InlineData("SEX_KBN=02;DISCOUNT_RATE_PRICE_KBN=02;DISCOUNT_VALUE=500", "1|-500|99|True|C1")>
-    Public Sub PassengerRulesCountOnlyTheQualifyingPassengers(change As String, expected As String)
+    <InlineData("SEX_KBN=01;DISCOUNT_RATE_PRICE_KBN=02;DISCOUNT_VALUE=500", "1|-500|99|True|C1", "02")>
+    <InlineData("AGE_FROM=;AGE_TO=60;DISCOUNT_RATE_PRICE_KBN=02;DISCOUNT_VALUE=500", "1|-500|99|True|C1")>
+    Public Sub PassengerRulesCountOnlyTheQualifyingPassengers(change As String, expected As String, Optional firstSex As String = "")
         ' The second passenger has no age but a birth date that makes her 69 at departure.
-        Dim passengers = Table("PAGE_04", "AGE:I,BIRTH,TITLE,SEX", {30, "1900/01/01", "MRS", ""}, {0, "1954/07/02", "MR", ""})
+        Dim passengers = Table("PAGE_04", "AGE:I,BIRTH,TITLE,SEX", {30, "1900/01/01", "MRS", firstSex}, {0, "1954/07/02", "MR", ""})
 
         Dim ds = New DiscountUtil().Calc("RT01", "S", "K", "G", "01", "2024/06/01", "1030", "2024/07/01", "2024/07/01", "2024/07/02",
                                         2, 0, 0, "", "", "", passengers, OrderLines("02|H01|2|10000"), "C1", Classes(change), Accounts(), "")

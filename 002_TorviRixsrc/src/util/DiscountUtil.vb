@@ -231,9 +231,10 @@ Public Class DiscountUtil
                     Dim RES_LIMIT_TIME As String = dr("RES_LIMIT_TIME")
                     Dim COUPON_CD_KEY As String = dr("COUPON_CD")
                     ' Zero or blank limits mean unrestricted: 999 nights, a 9,999,999 price cap,
-                    ' age up to 99, every weekday, and the full day from 0000 to 2359.
+                    ' age from 0 up to 99, every weekday, and the full day from 0000 to 2359.
                     If s3UPPER_LIMIT_STAY = 0 Then s3UPPER_LIMIT_STAY = 999
                     If UPPER_LIMIT_PRICE = 0 Then UPPER_LIMIT_PRICE = 9999999
+                    If AGE_FROM.Equals("") Then AGE_FROM = 0
                     If AGE_TO.Equals("") Then AGE_TO = 99
                     If RES_WEEK.Equals("") Then RES_WEEK = "1234567"
                     If RES_TIME_FROM.Equals("") Then RES_TIME_FROM = "0000"
@@ -351,7 +352,6 @@ Public Class DiscountUtil
                                             Case "02"
                                                 msg += "割引対象外です (女性限定)" + vbCrLf
                                         End Select
-                                        Exit For
                                     End If
                                 Else
                                     Select Case SEX_KBN
@@ -689,6 +689,9 @@ Public Class DiscountUtil
                     If Not s3UPPER_LIMIT_STAY > j Then
                         DISCOUNT_AMOUNT_DISCOUNT = 0
                     End If
+                    ' A rate of the whole-stay kind ("1") is taken on the whole ticket total, so only
+                    ' the first accepted night adds it.
+                    If s3STAY_KBN.Equals("1") AndAlso DISCOUNT_RATE_PRICE_KBN.Equals("01") AndAlso Not FIRST_FLG Then DISCOUNT_AMOUNT_DISCOUNT = 0
 
                     DISCOUNT_AMOUNT_TOTAL = DISCOUNT_AMOUNT_TOTAL + DISCOUNT_AMOUNT_DISCOUNT
 
