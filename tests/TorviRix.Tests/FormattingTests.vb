@@ -41,6 +41,7 @@ Public Class FormattingTests
     Public Sub RoundingHelpersRoundAwayFromOrTowardZero()
         Assert.Equal(13000, sv.ToRound(12500, -3))
         Assert.Equal(3, sv.ToRound(2.5, 0))
+        Assert.Equal(1.3, sv.ToRound(1.25, 1), 6)
         Assert.Equal(1.24, sv.ToRoundUp(1.231, 2), 6)
         Assert.Equal(-1.24, sv.ToRoundUp(-1.231, 2), 6)
         Assert.Equal(-1.23, sv.ToRoundDown(-1.239, 2), 6)

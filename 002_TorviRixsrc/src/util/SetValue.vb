@@ -751,7 +751,7 @@ Public Class SetValue
     ''' iDigitsを負の数にすると四捨五入する位置が整数の位より上になります。
     ''' 例: ToRound(12500, -3) = 13000
     ''' </remarks>
-    Public Function ToRound(ByVal dValue As Double, ByVal iDigits As Integer) As Integer
+    Public Function ToRound(ByVal dValue As Double, ByVal iDigits As Integer) As Double
         If iDigits < 0 Then
             ' For example, ToRound(12500, -3) uses dCoef = 1000: 12.5 rounds to 13, which gives
             ' 13000.
