@@ -120,15 +120,15 @@ Namespace util
 
                 If TICKET_TYPE.Contains("Y") Then
 
-                    RET_DAYS = zero(TICKET_TYPE.Substring(1, 2) * 360)
+                    RET_DAYS = zero(TICKET_TYPE.Substring(1, 2).Replace("Y", "") * 360)
 
                 ElseIf TICKET_TYPE.Contains("M") Then
 
-                    RET_DAYS = zero(TICKET_TYPE.Substring(1, 2) * 28)
+                    RET_DAYS = zero(TICKET_TYPE.Substring(1, 2).Replace("M", "") * 28)
 
                 ElseIf TICKET_TYPE.Contains("D") Then
 
-                    RET_DAYS = zero(TICKET_TYPE.Substring(1, 2))
+                    RET_DAYS = zero(TICKET_TYPE.Substring(1, 2).Replace("D", ""))
 
                 Else
 
