@@ -154,6 +154,7 @@ Public Class AirTests
     <InlineData("NH", "02", "1.0", "N008")>
     <InlineData("JAL", "02", "2", "L012")>
     <InlineData("SNJ", "02", "1", "E23")>
+    <InlineData("ORC", "01", "1", "L010")>
     <InlineData("SJ", "01", "1", "SS03")>
     <InlineData("NH", "03", "1", "")>
     <InlineData("XYZ", "01", "1", "")>

@@ -752,7 +752,7 @@ Public Class RealTicketUtil
                     GetAccCdShareHolderFee = "N009"
                 End If
             ' This group follows the same first-segment rule as NH, but with its own codes.
-            Case "JL", "JN", "NU", "JC", "RC"   'JAL, ORC, JTA, JAC（JAZ), RAC
+            Case "JL", "JN", "NU", "JC", "RC", "OC"   'JAL, JAC, JTA, JAC（JAZ), RAC, ORC
                 If CDbl(SEGMENT_SEQ) = 1 Then
                     Select Case GOING_RETURN_KBN
                         Case "01"
