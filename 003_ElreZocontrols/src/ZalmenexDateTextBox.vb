@@ -272,17 +272,21 @@ Public Class ZalmenexDateTextBox
             ' Caret ranges on yyyy/MM/dd: 0 to 4 step the year, 5 to 7 the month, and 8 and up the
             ' day. AddMonths and AddYears clamp the day to the target month, so the 31st stepped
             ' up from January lands on the last day of February. Stepping past year 1 or 9999
-            ' throws.
-            If position <= 4 Then
-                '年移動
-                edittedDate = edittedDate.AddYears(increment)
-            ElseIf 4 < position And position < 8 Then
-                '月移動
-                edittedDate = edittedDate.AddMonths(increment)
-            Else
-                '日移動
-                edittedDate = edittedDate.AddDays(increment)
-            End If
+            ' leaves the date as it is.
+            Try
+                If position <= 4 Then
+                    '年移動
+                    edittedDate = edittedDate.AddYears(increment)
+                ElseIf 4 < position And position < 8 Then
+                    '月移動
+                    edittedDate = edittedDate.AddMonths(increment)
+                Else
+                    '日移動
+                    edittedDate = edittedDate.AddDays(increment)
+                End If
+            Catch ex As ArgumentOutOfRangeException
+                Return
+            End Try
 
             Me.Text = edittedDate.ToString("yyyy'/'MM'/'dd")
             ' The caret goes back to the same index, so repeated presses keep stepping the same

@@ -232,16 +232,21 @@ Public Class ZalmenexDateTimePicker
 
             Dim edittedDate As Date = Date.Parse(Me.zalmenex_dtp_txtDate.Text)
 
-            If position <= 4 Then
-                '年移動
-                edittedDate = edittedDate.AddYears(increment)
-            ElseIf 4 < position And position < 8 Then
-                '月移動
-                edittedDate = edittedDate.AddMonths(increment)
-            Else
-                '日移動
-                edittedDate = edittedDate.AddDays(increment)
-            End If
+            Try
+                If position <= 4 Then
+                    '年移動
+                    edittedDate = edittedDate.AddYears(increment)
+                ElseIf 4 < position And position < 8 Then
+                    '月移動
+                    edittedDate = edittedDate.AddMonths(increment)
+                Else
+                    '日移動
+                    edittedDate = edittedDate.AddDays(increment)
+                End If
+            Catch ex As ArgumentOutOfRangeException
+                ' Stepping past year 1 or 9999 leaves the date as it is.
+                Return
+            End Try
 
             Me.zalmenex_dtp_txtDate.Text = edittedDate.ToString("yyyy'/'MM'/'dd")
             Me.zalmenex_dtp_txtDate.SelectionStart = position

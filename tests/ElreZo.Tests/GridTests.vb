@@ -309,6 +309,10 @@ Public Class GridTests
         FocusOn(box)
         Caret(box, 6)
         Assert.Equal({"2024/02/29", "2024/01/31"}, UpThenEscape(box))
+        box.Text = "9999/12/31"
+        Caret(box, 6)
+        Press(box, Keys.Up)
+        Assert.Equal("9999/12/31", box.Text)
     End Sub
 
     <Theory>

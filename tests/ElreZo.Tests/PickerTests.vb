@@ -38,6 +38,10 @@ Public Class PickerTests
         Dim box = picker.Controls.OfType(Of ZalmenexTextBox).Single()
         FocusOn(box)
         Assert.Equal({"2024/02/01", "2024/01/31"}, UpThenEscape(box))
+        box.Text = "0001/01/01"
+        Caret(box, -1)
+        Press(box, Keys.Down)
+        Assert.Equal("0001/01/01", box.Text)
     End Sub
 
     <Fact>

@@ -129,8 +129,9 @@ Public Class TextBoxTests
     <InlineData(6, Keys.Up, "2024/02/29")>
     <InlineData(9, Keys.Down, "2024/01/30")>
     <InlineData(-1, Keys.Up, "2024/02/01")>
-    Public Sub DateBoxStepsThePartUnderTheCaret(position As Integer, key As Keys, expected As String)
-        Dim box = Shown(New ZalmenexDateTextBox With {.Text = "2024/01/31"})
+    <InlineData(2, Keys.Up, "9999/12/31", "9999/12/31")>
+    Public Sub DateBoxStepsThePartUnderTheCaret(position As Integer, key As Keys, expected As String, Optional text As String = "2024/01/31")
+        Dim box = Shown(New ZalmenexDateTextBox With {.Text = text})
         Caret(box, position)
         Press(box, key)
         Assert.Equal(expected, box.Text)

@@ -231,15 +231,20 @@ Public Class ZalmenexDataGridViewDateTextBox
             Dim workDate As DateTime = DateTime.Parse(Text)
             ' Positions 0 to 4 step the year, 5 to 7 the month, 8 and after the day; e.g. a caret
             ' after "2024/0" is at position 6 and steps the month.
-            If cursorPosition <= 4 Then
-                workDate = workDate.AddYears(incValue)
-            ElseIf cursorPosition >= 8 Then
-                workDate = workDate.AddDays(incValue)
-            Else
-                ' AddMonths keeps the day where it can and otherwise uses the month's last day, so
-                ' the 31st stepped into a 30-day month becomes the 30th.
-                workDate = workDate.AddMonths(incValue)
-            End If
+            Try
+                If cursorPosition <= 4 Then
+                    workDate = workDate.AddYears(incValue)
+                ElseIf cursorPosition >= 8 Then
+                    workDate = workDate.AddDays(incValue)
+                Else
+                    ' AddMonths keeps the day where it can and otherwise uses the month's last day, so
+                    ' the 31st stepped into a 30-day month becomes the 30th.
+                    workDate = workDate.AddMonths(incValue)
+                End If
+            Catch ex As ArgumentOutOfRangeException
+                ' Stepping past year 1 or 9999 leaves the date as it is.
+                Return
+            End Try
             Text = workDate.ToString("yyyy'/'MM'/'dd")
             ' Setting Text moves the caret, so the position is restored to keep stepping the same
             ' field.
