@@ -8,7 +8,7 @@ Imports System.Windows.Forms
 Public Class ZalmenexCalendar
     Inherits MonthCalendar
 
-    Private _TargetTextBox As ZalmenexTextBox
+    Private _TargetTextBox As TextBox
 
     Public Sub New()
 
@@ -19,11 +19,11 @@ Public Class ZalmenexCalendar
 
     End Sub
 
-    Public Overloads Property TargetTextBox() As ZalmenexTextBox
+    Public Overloads Property TargetTextBox() As TextBox
         Get
             Return Me._TargetTextBox
         End Get
-        Set(ByVal value As ZalmenexTextBox)
+        Set(ByVal value As TextBox)
             Me._TargetTextBox = value
         End Set
     End Property

@@ -5,7 +5,7 @@ Imports ElreZo.controls.src.usaeltextbox
 ''' the constructor before the form loads.
 ''' </summary>
 Public Class ZalmenexMonthCalendar
-    Private _txtDate As ZalmenexTextBox
+    Private _txtDate As TextBox
 
     Public Sub New()
         InitializeComponent()

@@ -68,6 +68,14 @@ Public Class PickerTests
             Assert.True(popup.IsDisposed)
         End Using
         Assert.Equal("2024/03/15", box.Text)
+
+        ' An ordinary text box takes the chosen date as well.
+        Dim plain = Shown(New TextBox With {.Text = "2024/03/15"})
+        Using popup = Opened(New ZalmenexMonthCalendar(plain))
+            Calendar(popup).SetDate(#3/20/2024#)
+            Press(Calendar(popup), Keys.Enter)
+        End Using
+        Assert.Equal("2024/03/20", plain.Text)
     End Sub
 
     <Theory>
